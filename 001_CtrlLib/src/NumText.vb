@@ -9,6 +9,18 @@ Public Enum TextType
     [NumericOnly]
     ''' <summary>Integer value only.</summary>
     [IntegerOnly]
+    ' Names the forms' designers use for the three types above.
+    [UpperCase] = NoType
+    [AllCharacters] = NoType
+    [Text] = NoType
+    [ASCII] = NoType
+    [String] = NoType
+    [TypeDigit] = NoType
+    [TwoDigitFloat] = NumericOnly
+    [Numeric] = NumericOnly
+    [TypeFloat] = NumericOnly
+    [Number] = NumericOnly
+    [Integer] = IntegerOnly
 End Enum
 Partial Public Class NumText
     Inherits System.Windows.Forms.TextBox

@@ -8,6 +8,9 @@ Partial Public Class FrmPurch0
         Return ("" & v).Replace("'", "''")
     End Function
 
+    Public Sub spSaveBill()
+    End Sub
+
     Public Sub spEditBill()
         ' Every insert and update below runs inside one transaction, committed only after the bill
         ' master is updated.

@@ -1,0 +1,3 @@
+Public Class FrmLogin
+    Inherits System.Windows.Forms.Form
+End Class

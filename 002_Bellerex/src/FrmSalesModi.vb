@@ -1,0 +1,3 @@
+Public Class FrmSalesModi
+    Inherits System.Windows.Forms.Form
+End Class
