@@ -330,6 +330,10 @@ Public Class FrmSales
     'Save the sale bill
     Private Sub MenuSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click
         CLayer.TrialCheck(Today.Month, Today.Year)
+        spSaveBill()
+    End Sub
+
+    Sub spSaveBill()
         If Trim(TxtBillNo.Text) = "" Then
             MessageBox.Show("Enter the purchase bill no", "Save Purchase", MessageBoxButtons.OK, MessageBoxIcon.Information)
             TxtBillNo.Focus()
@@ -461,7 +465,12 @@ Public Class FrmSales
     ''' are cleared.
     ''' </summary>
     Sub ClearAll()
-        TxtBillNo.Text = Val(CLayer.getValue("select max(billno) from sales_mas")) + 1
+        Dim billVal As Object = CLayer.getValue("select max(billno) from sales_mas")
+        If Not billVal Is DBNull.Value Then
+            TxtBillNo.Text = Val(billVal) + 1
+        Else
+            TxtBillNo.Text = 1
+        End If
         TxtSCode.Text = ""
         TxtICode.Text = ""
         TxtQty.Text = ""

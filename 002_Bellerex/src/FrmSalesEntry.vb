@@ -254,7 +254,10 @@ Public Class FrmSalesEntry
     Private Sub MenuSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click
 
         TrialCheck(Today.Month, Today.Year)
+        spSaveBill()
+    End Sub
 
+    Sub spSaveBill()
         Dim str As String
         If Trim(TxtBillNo.Text) = "" Then
             MessageBox.Show("Enter the purchase bill no", "Save Purchase", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -346,6 +349,8 @@ Public Class FrmSalesEntry
         TxtLocn.Text = ""
         TxtSRate.Text = ""
         t.Rows.Clear()
+        TxtGTot.Text = "0"
+        TxtPaid.Text = "0"
         taxtot = 0
         nvtot = 0
         gtot = 0
@@ -527,7 +532,7 @@ Public Class FrmSalesEntry
 
     ''' <summary>
     ''' Keeps one sales_mas row per date for customer code 'NB' and reuses it. Otherwise the next
-    ''' number is max + 1. Val turns a non-numeric result into 0, which gives bill 1.
+    ''' number is max + 1; with no sales yet max is DBNull and the number is 1.
     ''' </summary>
     Function getBillNumber() As Integer
         Dim bno As String
@@ -536,7 +541,12 @@ Public Class FrmSalesEntry
         ' Jet date literals go between # signs.
         bno = getValue("select billno from sales_mas where bdate=#" & theDate & "# and ccode='NB'")
         If bno = "" Then
-            bno = Val(getValue("select max(billno) from sales_mas")) + 1
+            Dim billVal As Object = getValue("select max(billno) from sales_mas")
+            If Not billVal Is DBNull.Value Then
+                bno = Val(billVal) + 1
+            Else
+                bno = 1
+            End If
             ' Creates the bill header and a sales_acc row with paid and total set to 0, which
             ' saving later adds to.
             str = "insert into sales_mas values(" & bno & ",#" & theDate & "#,'NB','NB/" & theDate & "')"
