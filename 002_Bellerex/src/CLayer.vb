@@ -68,6 +68,16 @@ Public Class CLayer
         ccmd.CommandText = sql
         Return ccmd.ExecuteNonQuery
     End Function
+    Shared Function exeUpdate(ByVal sql As String, ByVal ParamArray values() As Object) As Integer
+        ' Like exeUpdate(sql) but on its own command, binding values to the ? placeholders in order.
+        Dim cmd As OleDbCommand = c.CreateCommand
+        cmd.Transaction = ccmd.Transaction
+        cmd.CommandText = sql
+        For Each v As Object In values
+            cmd.Parameters.AddWithValue("?", v)
+        Next
+        Return cmd.ExecuteNonQuery
+    End Function
     ''' <summary>
     ''' Uses its own connection outside any transaction from beginTrans. Returns the number of rows
     ''' affected.

@@ -170,6 +170,8 @@ Public Class FrmPurch1
             Next
             SqlStr = "delete from purch_mas where billno='" & SqlText(TxtBillNo.Text) & "'"
             CLayer.exeUpdate(SqlStr)
+            CLayer.exeUpdate("delete from purch_det where billno=?", TxtBillNo.Text)
+            CLayer.exeUpdate("delete from purch_acc where billno=?", TxtBillNo.Text)
             CLayer.commitTrans()
             spClearAll()
         End If

@@ -377,7 +377,7 @@ Public Class FrmSales
                 CLayer.beginTrans()
                 'Save customer
                 If CLayer.check("select * from cust_mas where scode='" & SqlStr(TxtSCode.Text) & "'") = False Then
-                    sql = "insert into cust_mas values('" + SqlStr(Trim(TxtSCode.Text)) + "','" + SqlStr(Trim(TxtSName.Text)) + "','" + SqlStr(TxtSAddr.Text) + "','" + SqlStr(TxtSPhone.Text) + "','Nil','" + SqlStr(TxtTinNo.Text) + "')"
+                    sql = "insert into cust_mas(scode,sname,saddr,sphone,semail,stinno) values('" + SqlStr(Trim(TxtSCode.Text)) + "','" + SqlStr(Trim(TxtSName.Text)) + "','" + SqlStr(TxtSAddr.Text) + "','" + SqlStr(TxtSPhone.Text) + "','Nil','" + SqlStr(TxtTinNo.Text) + "')"
                     CLayer.exeUpdate(sql)
                 End If
                 'Save sales master
