@@ -1,0 +1,123 @@
+''' <summary>
+''' Sales > Billing, Delete Sales and General sales, opened from FrmMain's menus on a fresh
+''' database stocked with two items: I1 batch X1 (10 at 1250, tax 4%) and I2 batch Y1 (20 at
+''' 100, tax 12.5%).
+''' </summary>
+Public Class SalesTests
+    Private main As New FrmMain
+
+    Public Sub New()
+        Ui.FreshDb()
+        CLayer.executeUpdate("insert into item_mas values('I1','Phone','1100','Nokia',5,4,1250,'R1','Box','Phone','S1')")
+        CLayer.executeUpdate("insert into item_mas values('I2','Charger','C1','Nokia',5,12.5,99.5,'R2','Pkt','Acc','S1')")
+        CLayer.executeUpdate("insert into item_stock values('I1','X1','Phone',1000,1250,4,0,10,'31-Dec-2030',1100)")
+        CLayer.executeUpdate("insert into item_stock values('I2','Y1','Charger',50,100,12.5,0,20,'1-Jan-2031',80)")
+        Ui.Watch()
+        CLayer.mainForm = main
+        main.Show()
+    End Sub
+
+    Private Function Open(ByVal item As ToolStripMenuItem) As Form
+        Ui.Click(item)
+        Return main.MdiChildren(main.MdiChildren.Length - 1)
+    End Function
+
+    ' Types an item line into FrmSales or FrmSalesEntry: code and batch with Enter, then the quantity.
+    Private Sub Line(ByVal code As Control, ByVal batch As Control, ByVal qty As Control, ByVal icode As String, ByVal n As String)
+        code.Text = icode
+        Ui.Key(code, ChrW(13))
+        Ui.Key(batch, ChrW(13))
+        qty.Text = n
+    End Sub
+
+    ' Bill 1 for the new customer C1: 2 of I1 (2600) and 3 of I2 (337.5), 1000 paid.
+    Private Function SaveBill() As FrmSales
+        Dim f As FrmSales = Open(main.MnuBilling)
+        f.TxtSCode.Text = "C1"
+        Ui.Key(f.TxtSCode, ChrW(13))
+        f.TxtSName.Text = "Ravi"
+        f.TxtSAddr.Text = "Main St"
+        f.TxtIDesc.Text = "IME1"
+        Line(f.TxtICode, f.CmbBatch, f.TxtQty, "I1", "2")
+        Ui.Click(f.BtnAdd)
+        Line(f.TxtICode, f.CmbBatch, f.TxtQty, "i2", "3")
+        Ui.Click(f.BtnAdd)
+        f.TxtPaid.Text = "1000"
+        f.spSaveBill()
+        Return f
+    End Function
+
+    Private Function Value(ByVal sql As String) As Object
+        Return CLayer.getValue(sql)
+    End Function
+
+    <Fact>
+    Public Sub BillOfTwoLinesForANewCustomer()
+        SaveBill().Dispose()
+        Assert.Equal(New String() {"Supplier not found", "Do you want to save ?"}, Ui.Messages.ToArray())
+        Assert.Equal("Ravi", Value("select sname from cust_mas where scode='C1'"))
+        Assert.Equal("Ravi", Value("select cname from sales_mas where billno=1 and ccode='C1'"))
+        Assert.Equal(2.0, Value("select count(*) from sales_det where billno=1"))
+        Assert.Equal(337.5, Value("select totamt from sales_det where billno=1 and icode='I2' and ibatch='Y1' and qty=3"))
+        Assert.Equal(2937.5, Value("select tamt from sales_acc where billno=1 and pamt=1000 and adesc='Bill Amount'"))
+        Assert.Equal(8.0, Value("select cstock from item_stock where icode='I1'"))
+        Assert.Equal(17.0, Value("select cstock from item_stock where icode='I2'"))
+    End Sub
+
+    <Fact>
+    Public Sub QuantityAboveTheStockIsRefused()
+        Dim f As FrmSales = Open(main.MnuBilling)
+        Line(f.TxtICode, f.CmbBatch, f.TxtQty, "I1", "11")
+        Assert.Equal("Stock Less...!", Ui.Messages(0))
+        Assert.False(f.BtnAdd.Enabled)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub NewGivesTheNextBillNumber()
+        Dim f As FrmSales = Open(main.MnuBilling)
+        Ui.Click(f.Button4)
+        Assert.Equal("1", f.TxtBillNo.Text)
+        f.Dispose()
+        f = SaveBill()
+        Ui.Click(f.Button4)
+        Assert.Equal("2", f.TxtBillNo.Text)
+        Assert.Equal(0, f.t.Rows.Count)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub DeleteSalesRestoresTheStock()
+        SaveBill().Dispose()
+        Dim f As FrmSalesModi = Open(main.MnuSDelBill)
+        f.TxtBillNo.Text = "1"
+        Ui.Key(f.TxtBillNo, ChrW(13))
+        Assert.Equal("Ravi", f.TxtSName.Text)
+        Assert.Equal(2, f.t.Rows.Count)
+        Assert.Equal("2937.5", f.TxtGTot.Text)
+        Ui.Click(f.BtnDelB)
+        Assert.Equal(10.0, Value("select cstock from item_stock where icode='I1'"))
+        Assert.Equal(20.0, Value("select cstock from item_stock where icode='I2'"))
+        Assert.Equal(0.0, Value("select count(*) from sales_det") + Value("select count(*) from sales_acc") + Value("select count(*) from sales_mas"))
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub TwoGeneralSalesAddUpInTheDaysAccountOnce()
+        Dim f As FrmSalesEntry = Open(main.MnuGenSales)
+        Assert.Equal("1", f.TxtBillNo.Text)
+        Line(f.TxtICode, f.CmbBatch, f.TxtQty, "I1", "1")
+        Ui.Click(f.BtnAdd)
+        f.TxtPaid.Text = "1300"
+        f.spSaveBill()
+        Line(f.TxtICode, f.CmbBatch, f.TxtQty, "I2", "2")
+        Ui.Click(f.BtnAdd)
+        f.TxtPaid.Text = "225"
+        f.spSaveBill()
+        Assert.Equal(1525.0, Value("select tamt from sales_acc where billno=1 and pamt=1525"))
+        Assert.Equal(1.0, Value("select count(*) from sales_acc"))
+        Assert.Equal(2.0, Value("select count(*) from sales_det where billno=1"))
+        Assert.Equal(18.0, Value("select cstock from item_stock where icode='I2'"))
+        f.Dispose()
+    End Sub
+End Class
