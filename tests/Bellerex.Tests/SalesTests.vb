@@ -31,8 +31,9 @@ Public Class SalesTests
     End Sub
 
     ' Bill 1 for the new customer C1: 2 of I1 (2600) and 3 of I2 (337.5), 1000 paid.
-    Private Function SaveBill() As FrmSales
+    Private Function SaveBill(Optional ByVal print As Boolean = False) As FrmSales
         Dim f As FrmSales = Open(main.MnuBilling)
+        f.ChkPrint.Checked = print
         f.TxtSCode.Text = "C1"
         Ui.Key(f.TxtSCode, ChrW(13))
         f.TxtSName.Text = "Ravi"
@@ -46,6 +47,17 @@ Public Class SalesTests
         f.spSaveBill()
         Return f
     End Function
+
+    ' From a timer, runs act on each visible form of the given type until act returns True.
+    Private Sub WhenShown(ByVal type As Type, ByVal act As Func(Of Form, Boolean))
+        Dim tm As New Timer With {.Interval = 100}
+        AddHandler tm.Tick, Sub()
+                                For Each w As Form In New ArrayList(Application.OpenForms)
+                                    If tm.Enabled AndAlso type.IsInstanceOfType(w) AndAlso w.Visible AndAlso act(w) Then tm.Stop()
+                                Next
+                            End Sub
+        tm.Start()
+    End Sub
 
     Private Function Value(ByVal sql As String) As Object
         Return CLayer.getValue(sql)
@@ -118,6 +130,38 @@ Public Class SalesTests
         Assert.Equal(1.0, Value("select count(*) from sales_acc"))
         Assert.Equal(2.0, Value("select count(*) from sales_det where billno=1"))
         Assert.Equal(18.0, Value("select cstock from item_stock where icode='I2'"))
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub PrintBillShowsTheLinesAndTheAmountInWords()
+        Dim v As FrmRptView = Nothing
+        WhenShown(GetType(FrmRptView), Function(w)
+                                           v = w
+                                           w.Close()
+                                           Return True
+                                       End Function)
+        SaveBill(True).Dispose()
+        Assert.Equal("Phone", v.RptView.Grid.Rows(0).Cells("iname").Value)
+        Assert.Equal("Charger", v.RptView.Grid.Rows(1).Cells("iname").Value)
+        Assert.Equal("Two Thousand Nine Hundred And  Theirtye Seven Rupees Fifty Paise  Only.", v.RptView.TextBox.Text)
+    End Sub
+
+    <Fact>
+    Public Sub GeneralSalePreviewDrawsTheSale()
+        Dim f As FrmSalesEntry = Open(main.MnuGenSales)
+        Dim pages As New List(Of String)
+        AddHandler f.PDoc.PrintPage, Sub(s, e) pages.Add(f.t.Rows(0)("iname") & f.t.Rows.Count & e.HasMorePages)
+        WhenShown(GetType(PrintPreviewDialog), Function(w)
+                                                   If pages.Count > 0 Then w.Close()
+                                                   Return pages.Count > 0
+                                               End Function)
+        f.ChkPrint.Checked = True
+        Line(f.TxtICode, f.CmbBatch, f.TxtQty, "I1", "1")
+        Ui.Click(f.BtnAdd)
+        f.TxtPaid.Text = "0"
+        f.spSaveBill()
+        Assert.Equal(New String() {"Phone1False"}, pages.ToArray())
         f.Dispose()
     End Sub
 End Class
