@@ -30,6 +30,19 @@ Public Class CLayer
         Return dr
     End Function
 
+    Shared Function exeSelect(ByVal sql As String, ByVal ParamArray values() As Object) As OleDbDataReader
+        Dim c As New OleDbConnection
+        c.ConnectionString = str
+        c.Open()
+        Dim cmd As OleDbCommand = c.CreateCommand
+        cmd.CommandText = sql
+        For Each v As Object In values
+            cmd.Parameters.AddWithValue("?", v)
+        Next
+        Dim dr As OleDbDataReader = cmd.ExecuteReader
+        Return dr
+    End Function
+
     Shared Function getDataSet(ByVal sql As String) As DataSet
         Dim c As New OleDbConnection
         c.ConnectionString = str
@@ -67,6 +80,16 @@ Public Class CLayer
         ' Nothing.
         ccmd.CommandText = sql
         Return ccmd.ExecuteNonQuery
+    End Function
+    Shared Function exeUpdate(ByVal sql As String, ByVal ParamArray values() As Object) As Integer
+        ' Like exeUpdate(sql) but on its own command, binding values to the ? placeholders in order.
+        Dim cmd As OleDbCommand = c.CreateCommand
+        cmd.Transaction = ccmd.Transaction
+        cmd.CommandText = sql
+        For Each v As Object In values
+            cmd.Parameters.AddWithValue("?", v)
+        Next
+        Return cmd.ExecuteNonQuery
     End Function
     ''' <summary>
     ''' Uses its own connection outside any transaction from beginTrans. Returns the number of rows

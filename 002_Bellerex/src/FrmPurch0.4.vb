@@ -3,6 +3,10 @@ Partial Public Class FrmPurch0
 
     Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click, BtnSave.Click
         TrialCheck(Today.Month, Today.Year)
+        spSave()
+    End Sub
+
+    Sub spSave()
         If Trim(TxtBillNo.Text) = "" Then
             MessageBox.Show("Enter the purchase bill no", "Save Purchase", MessageBoxButtons.OK, MessageBoxIcon.Information)
             TxtBillNo.Focus()
@@ -87,7 +91,7 @@ Partial Public Class FrmPurch0
         TxtICode.Focus()
     End Sub
 
-    Private Sub TxtIRate_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtIRate.TextChanged
+    Private Sub TxtIRate_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtIRate.TextChanged, TxtQty.TextChanged, TxtDisc.TextChanged, TxtTaxP.TextChanged
         ' Val reads blank or non-numeric text as 0. For example, rate 50 and qty 4 give gross 200,
         ' discount 10 gives net 190, tax 5% gives 9.5, and the total is 199.5.
         TxtGross.Text = Val(TxtIRate.Text) * Val(TxtQty.Text)

@@ -9,6 +9,30 @@ Partial Public Class FrmPurch0
     End Function
 
     Public Sub spSaveBill()
+        ' One transaction: header, each line with its stock, then the bill's account row.
+        Dim r As DataRow
+        Dim bno As String = Trim(TxtBillNo.Text)
+        Try
+            CLayer.beginTrans()
+            CLayer.exeUpdate("insert into purch_mas values(?,?,?,?,?)", bno, DtpBDate.Value.Date, TxtSCode.Text, TxtSName.Text, Val(TxtPaid.Text))
+            For Each r In t.Rows
+                CLayer.exeUpdate("insert into purch_det values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", bno, r("slno"), r("icode"), r("batch"), r("iname"), r("mrp"), r("trate"), r("irate"), r("qty"), r("cdisc"), r("NValue"), r("taxamt"), r("total"), r("gift"), r("edate"))
+                ' The update sees this transaction's rows, so a new batch met twice is inserted once.
+                If CLayer.exeUpdate("update item_stock set cstock=cstock+? where icode=? and ibatch=?", Val(r("qty")), r("icode"), r("batch")) = 0 Then
+                    CLayer.exeUpdate("insert into item_stock values(?,?,?,?,?,?,?,?,?,?)", r("icode"), r("batch"), r("iname"), r("irate"), r("mrp"), r("trate"), r("cdisc"), r("qty"), r("edate"), r("mrate"))
+                End If
+            Next
+            CLayer.exeUpdate("insert into purch_acc values(?,?,?,?,?,'Bill Amount','Nil','Nil','1-Jan-1900','Nil')", bno, DtpBDate.Value.Date, TxtSCode.Text, Val(TxtGTot.Text), Val(TxtPaid.Text))
+            CLayer.commitTrans()
+            spClearAll()
+        Catch ex As OleDbException
+            If ex.ErrorCode = -2147467259 Then
+                MsgBox("Already existing bill no.", MsgBoxStyle.Exclamation, "Save")
+            Else
+                MsgBox(ex.Message)
+            End If
+            CLayer.undoTrans()
+        End Try
     End Sub
 
     Public Sub spEditBill()
