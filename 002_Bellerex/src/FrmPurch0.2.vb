@@ -5,7 +5,6 @@ Partial Public Class FrmPurch0
     Inherits System.Windows.Forms.Form
 
     Private Sub FrmPurch0_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        editmode = False
         DtpBDate.Value = Date.Today
         DtpEDate.Value = Date.Today
         TxtIName.Text = ""
@@ -90,7 +89,7 @@ Partial Public Class FrmPurch0
             Exit Sub
         End If
         If Trim(TxtBatch.Text) = "" Then
-            MsgBox("Batch is empty .", MsgBoxStyle.Exclamation, "Add")
+            MsgBox("Batch is empty.", MsgBoxStyle.Exclamation, "Add")
             TxtBatch.Focus()
             Exit Sub
         End If

@@ -79,7 +79,7 @@ Partial Public Class FrmPurch0
 
     ''' <summary>
     ''' Leaves the form ready for a new bill number: the item panel is disabled until a bill is
-    ''' found, and the totals read "0" so later Val sums start from zero.
+    ''' found or New is pressed, and the totals read "0" so later Val sums start from zero.
     ''' </summary>
     Public Sub spClearAll()
         TxtBillNo.Enabled = True
