@@ -61,6 +61,24 @@ Public Class CLayer
         End Try
     End Function
 
+    Shared Function getValue(ByVal sql As String, ByVal ParamArray values() As Object)
+        Dim c As New OleDbConnection
+        c.ConnectionString = str
+        c.Open()
+        Dim cmd As OleDbCommand = c.CreateCommand
+        cmd.CommandText = sql
+        For Each v As Object In values
+            cmd.Parameters.AddWithValue("?", v)
+        Next
+        Dim dr = cmd.ExecuteScalar()
+        c.Close()
+        Try
+            Return dr
+        Catch ex As Exception
+            Return Nothing
+        End Try
+    End Function
+
     Shared Function exeUpdate(ByVal sql As String) As Integer
         ' Runs on the shared command from beginTrans, so it joins that transaction. Call
         ' beginTrans first and commitTrans or undoTrans afterwards; without beginTrans, ccmd is
@@ -373,9 +391,9 @@ Public Class CLayer
         loginUser = PersonType.Admin
         mainForm = New FrmMain()
         With New FrmSpalsh
-            ' End stops the application as soon as the splash dialog closes.
+            ' After the splash, the login and the main window run on the loop below until an End.
             .ShowDialog()
         End With
-        End
+        Application.Run()
     End Sub
 End Class

@@ -23,6 +23,7 @@ Partial Class FrmMain
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmMain))
         Me.Status1 = New System.Windows.Forms.ToolStripStatusLabel
+        Me.StatusStrip1 = New System.Windows.Forms.StatusStrip
         Me.MnuSysAbout = New System.Windows.Forms.ToolStripMenuItem
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.LogOffToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
@@ -75,6 +76,7 @@ Partial Class FrmMain
         Me.SystemToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.Panel1.SuspendLayout()
         Me.MenuStrip1.SuspendLayout()
+        Me.StatusStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
         'Status1
@@ -85,6 +87,14 @@ Partial Class FrmMain
         Me.Status1.Name = "Status1"
         Me.Status1.Size = New System.Drawing.Size(63, 17)
         Me.Status1.Text = "User : Xxxx"
+        '
+        'StatusStrip1
+        '
+        Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Status1})
+        Me.StatusStrip1.Location = New System.Drawing.Point(0, 430)
+        Me.StatusStrip1.Name = "StatusStrip1"
+        Me.StatusStrip1.Size = New System.Drawing.Size(713, 22)
+        Me.StatusStrip1.TabIndex = 8
         '
         'MnuSysAbout
         '
@@ -402,6 +412,7 @@ Partial Class FrmMain
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.ClientSize = New System.Drawing.Size(713, 452)
+        Me.Controls.Add(Me.StatusStrip1)
         Me.Controls.Add(Me.MenuStrip1)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.IsMdiContainer = True
@@ -412,11 +423,14 @@ Partial Class FrmMain
         Me.Panel1.ResumeLayout(False)
         Me.MenuStrip1.ResumeLayout(False)
         Me.MenuStrip1.PerformLayout()
+        Me.StatusStrip1.ResumeLayout(False)
+        Me.StatusStrip1.PerformLayout()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
     End Sub
     Friend WithEvents Status1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
     Friend WithEvents MnuSysAbout As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LogOffToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem

@@ -251,7 +251,7 @@ Public Class FrmMain
     End Sub
 
     Private Sub LogOff_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LogOffToolStripMenuItem1.Click
-        Me.Close()
+        mainForm = New FrmMain
         Me.Dispose()
         Dim f As New FrmLogin
         f.ShowDialog()

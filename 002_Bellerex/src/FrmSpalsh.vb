@@ -81,7 +81,7 @@ Public Class FrmSpalsh
             Timer1.Enabled = False
             TrialCheck(Today.Month, Today.Year)
             regiCheck()
-            Me.Dispose(False)
+            Me.Dispose(True)
             Me.Close()
             Dim frm As FrmLogin = New FrmLogin()
             frm.Show()
