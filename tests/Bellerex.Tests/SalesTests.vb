@@ -41,7 +41,7 @@ Public Class SalesTests
         f.TxtIDesc.Text = "IME1"
         Line(f.TxtICode, f.CmbBatch, f.TxtQty, "I1", "2")
         Ui.Click(f.BtnAdd)
-        Line(f.TxtICode, f.CmbBatch, f.TxtQty, "i2", "3")
+        Line(f.TxtICode, f.CmbBatch, f.TxtQty, "I2", "3")
         Ui.Click(f.BtnAdd)
         f.TxtPaid.Text = "1000"
         f.spSaveBill()
@@ -59,6 +59,20 @@ Public Class SalesTests
         tm.Start()
     End Sub
 
+    ' Opens a report from FrmMain's menu, answering its date box (if it has one) with today, and
+    ' returns the rows of the report window's grid.
+    Private Function Report(ByVal item As ToolStripMenuItem, Optional ByVal dated As Boolean = True) As DataRowCollection
+        If dated Then WhenShown(GetType(FrmInputBox), Function(w)
+                                                          Dim b As FrmInputBox = w
+                                                          b.DtpFrom.Value = Today
+                                                          b.DtpTo.Value = Today
+                                                          Ui.Click(b.BtnOk)
+                                                          Return True
+                                                      End Function)
+        Dim F As FrmPurchV1 = Open(item)
+        Return CType(F.DataGrid1.DataSource, DataSet).Tables(0).Rows
+    End Function
+
     Private Function Value(ByVal sql As String) As Object
         Return CLayer.getValue(sql)
     End Function
@@ -74,6 +88,28 @@ Public Class SalesTests
         Assert.Equal(2937.5, Value("select tamt from sales_acc where billno=1 and pamt=1000 and adesc='Bill Amount'"))
         Assert.Equal(8.0, Value("select cstock from item_stock where icode='I1'"))
         Assert.Equal(17.0, Value("select cstock from item_stock where icode='I2'"))
+    End Sub
+
+    <Fact>
+    Public Sub AKnownCustomerAndTheRateLastCharged()
+        Dim f As FrmSales = SaveBill()
+        Ui.Click(f.Button4)
+        f.TxtSCode.Text = "c1"
+        Ui.Key(f.TxtSCode, ChrW(13))
+        Assert.Equal(New String() {"Ravi", "Main St", "Nil", "Nil"}, New String() {f.TxtSName.Text, f.TxtSAddr.Text, f.TxtSPhone.Text, f.TxtTinNo.Text})
+        Line(f.TxtICode, f.CmbBatch, f.TxtQty, "I1", "1")
+        Assert.Equal(New String() {"1250", "31-Dec-2030", "8", "1100", "1250"}, New String() {f.TxtSRate.Text, f.TxtEDate.Text, f.TxtStock.Text, f.TxtMRate.Text, f.TxtPRate.Text})
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub SavingTheSameBillAgainIsRefusedAndRolledBack()
+        Dim f As FrmSales = SaveBill()
+        f.spSaveBill()
+        Assert.Equal("Already existing bill no.", Ui.Messages(Ui.Messages.Count - 1))
+        Assert.Equal(8.0, Value("select cstock from item_stock where icode='I1'"))
+        Assert.Equal(2.0, Value("select count(*) from sales_det"))
+        f.Dispose()
     End Sub
 
     <Fact>
@@ -112,6 +148,7 @@ Public Class SalesTests
         Assert.Equal(20.0, Value("select cstock from item_stock where icode='I2'"))
         Assert.Equal(0.0, Value("select count(*) from sales_det") + Value("select count(*) from sales_acc") + Value("select count(*) from sales_mas"))
         f.Dispose()
+        Assert.Equal(0, Report(main.MnuBSumm).Count)
     End Sub
 
     <Fact>
@@ -163,5 +200,53 @@ Public Class SalesTests
         f.spSaveBill()
         Assert.Equal(New String() {"Phone1False"}, pages.ToArray())
         f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub SalesBillSummary()
+        SaveBill().Dispose()
+        Dim r As DataRowCollection = Report(main.MnuBSumm)
+        Assert.Equal(1, r.Count)
+        Assert.Equal(New Object() {1.0, Today, "C1", "Ravi", 2937.5, 1000.0, 1937.5}, r(0).ItemArray)
+    End Sub
+
+    <Fact>
+    Public Sub SalesItemSummery()
+        SaveBill().Dispose()
+        Dim r As DataRowCollection = Report(main.MnuISalesSumm)
+        Assert.Equal(2, r.Count)
+        Assert.Equal(New Object() {"I1", "Phone", "X1", 1250.0, 2.0, 2500.0}, r(0).ItemArray)
+        Assert.Equal(New Object() {"I2", "Charger", "Y1", 100.0, 3.0, 300.0}, r(1).ItemArray)
+    End Sub
+
+    <Fact>
+    Public Sub ProfitStatement()
+        SaveBill().Dispose()
+        Dim r As DataRowCollection = Report(main.MnuProfitStmt)
+        Assert.Equal(2, r.Count)
+        Assert.Equal(New Object() {"I2", "Charger", "Y1", 100.0, 50.0, 3.0, 150.0, 300.0, 150.0}, r(0).ItemArray)
+        Assert.Equal(New Object() {"I1", "Phone", "X1", 1250.0, 1000.0, 2.0, 2000.0, 2500.0, 500.0}, r(1).ItemArray)
+    End Sub
+
+    <Fact>
+    Public Sub CustomerNetCredit()
+        SaveBill().Dispose()
+        Dim r As DataRowCollection = Report(main.NetDueToolStripMenuItem1, False)
+        Assert.Equal(1, r.Count)
+        Assert.Equal(New Object() {"C1", "Ravi", 1937.5}, r(0).ItemArray)
+        Assert.EndsWith("Total Due :1,937.50", CType(main.MdiChildren(main.MdiChildren.Length - 1), FrmPurchV1).LabSum.Text)
+    End Sub
+
+    <Fact>
+    Public Sub GeneralSalesSummary()
+        Dim f As FrmSalesEntry = Open(main.MnuGenSales)
+        Line(f.TxtICode, f.CmbBatch, f.TxtQty, "I1", "1")
+        Ui.Click(f.BtnAdd)
+        f.TxtPaid.Text = "1000"
+        f.spSaveBill()
+        f.Dispose()
+        Dim r As DataRowCollection = Report(main.MnuGenSalesSumm)
+        Assert.Equal(1, r.Count)
+        Assert.Equal(New Object() {1.0, Today, "NB", "NB/" & Format(Today, "dd-MMM-yyyy"), 1300.0, 1000.0, 300.0}, r(0).ItemArray)
     End Sub
 End Class
