@@ -4,6 +4,7 @@
 ''' 100, tax 12.5%).
 ''' </summary>
 Public Class SalesTests
+    Implements IDisposable
     Private main As New FrmMain
 
     Public Sub New()
@@ -15,6 +16,10 @@ Public Class SalesTests
         Ui.Watch()
         CLayer.mainForm = main
         main.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        main.Hide()
     End Sub
 
     Private Function Open(ByVal item As ToolStripMenuItem) As Form
@@ -59,9 +64,8 @@ Public Class SalesTests
         tm.Start()
     End Sub
 
-    ' Opens a report from FrmMain's menu, answering its date box (if it has one) with today, and
-    ' returns the rows of the report window's grid.
-    Private Function Report(ByVal item As ToolStripMenuItem, Optional ByVal dated As Boolean = True) As DataRowCollection
+    ' Opens a report from FrmMain's menu, answering its date box (if it has one) with today.
+    Private Function Report(ByVal item As ToolStripMenuItem, Optional ByVal dated As Boolean = True) As FrmPurchV1
         If dated Then WhenShown(GetType(FrmInputBox), Function(w)
                                                           Dim b As FrmInputBox = w
                                                           b.DtpFrom.Value = Today
@@ -69,8 +73,13 @@ Public Class SalesTests
                                                           Ui.Click(b.BtnOk)
                                                           Return True
                                                       End Function)
-        Dim F As FrmPurchV1 = Open(item)
-        Return CType(F.DataGrid1.DataSource, DataSet).Tables(0).Rows
+        Return Open(item)
+    End Function
+
+    ' The rows of a report window's grid; the window is closed.
+    Private Function Rows(ByVal f As FrmPurchV1) As DataRowCollection
+        Rows = CType(f.DataGrid1.DataSource, DataSet).Tables(0).Rows
+        Ui.Click(f.Button1)
     End Function
 
     Private Function Value(ByVal sql As String) As Object
@@ -135,20 +144,22 @@ Public Class SalesTests
     End Sub
 
     <Fact>
-    Public Sub DeleteSalesRestoresTheStock()
+    Public Sub DeleteSalesRestoresTheStockAndDropsTheBillFromTheSummary()
+        SaveBill().Dispose()
         SaveBill().Dispose()
         Dim f As FrmSalesModi = Open(main.MnuSDelBill)
         f.TxtBillNo.Text = "1"
         Ui.Key(f.TxtBillNo, ChrW(13))
-        Assert.Equal("Ravi", f.TxtSName.Text)
+        Assert.Equal(New String() {Format(Today, "dd-MMM-yyyy"), "C1", "Ravi", "2937.5"}, New String() {f.DtpBDate.Text, f.TxtSCode.Text, f.TxtSName.Text, f.TxtGTot.Text})
         Assert.Equal(2, f.t.Rows.Count)
-        Assert.Equal("2937.5", f.TxtGTot.Text)
         Ui.Click(f.BtnDelB)
-        Assert.Equal(10.0, Value("select cstock from item_stock where icode='I1'"))
-        Assert.Equal(20.0, Value("select cstock from item_stock where icode='I2'"))
-        Assert.Equal(0.0, Value("select count(*) from sales_det") + Value("select count(*) from sales_acc") + Value("select count(*) from sales_mas"))
+        Assert.Equal(8.0, Value("select cstock from item_stock where icode='I1'"))
+        Assert.Equal(17.0, Value("select cstock from item_stock where icode='I2'"))
+        Assert.Equal(0.0, Value("select count(*) from sales_det where billno=1") + Value("select count(*) from sales_acc where billno=1") + Value("select count(*) from sales_mas where billno=1"))
         f.Dispose()
-        Assert.Equal(0, Report(main.MnuBSumm).Count)
+        Dim r As DataRowCollection = Rows(Report(main.MnuBSumm))
+        Assert.Equal(1, r.Count)
+        Assert.Equal(2.0, r(0)("billno"))
     End Sub
 
     <Fact>
@@ -205,7 +216,7 @@ Public Class SalesTests
     <Fact>
     Public Sub SalesBillSummary()
         SaveBill().Dispose()
-        Dim r As DataRowCollection = Report(main.MnuBSumm)
+        Dim r As DataRowCollection = Rows(Report(main.MnuBSumm))
         Assert.Equal(1, r.Count)
         Assert.Equal(New Object() {1.0, Today, "C1", "Ravi", 2937.5, 1000.0, 1937.5}, r(0).ItemArray)
     End Sub
@@ -213,7 +224,7 @@ Public Class SalesTests
     <Fact>
     Public Sub SalesItemSummery()
         SaveBill().Dispose()
-        Dim r As DataRowCollection = Report(main.MnuISalesSumm)
+        Dim r As DataRowCollection = Rows(Report(main.MnuISalesSumm))
         Assert.Equal(2, r.Count)
         Assert.Equal(New Object() {"I1", "Phone", "X1", 1250.0, 2.0, 2500.0}, r(0).ItemArray)
         Assert.Equal(New Object() {"I2", "Charger", "Y1", 100.0, 3.0, 300.0}, r(1).ItemArray)
@@ -222,7 +233,7 @@ Public Class SalesTests
     <Fact>
     Public Sub ProfitStatement()
         SaveBill().Dispose()
-        Dim r As DataRowCollection = Report(main.MnuProfitStmt)
+        Dim r As DataRowCollection = Rows(Report(main.MnuProfitStmt))
         Assert.Equal(2, r.Count)
         Assert.Equal(New Object() {"I2", "Charger", "Y1", 100.0, 50.0, 3.0, 150.0, 300.0, 150.0}, r(0).ItemArray)
         Assert.Equal(New Object() {"I1", "Phone", "X1", 1250.0, 1000.0, 2.0, 2000.0, 2500.0, 500.0}, r(1).ItemArray)
@@ -231,10 +242,11 @@ Public Class SalesTests
     <Fact>
     Public Sub CustomerNetCredit()
         SaveBill().Dispose()
-        Dim r As DataRowCollection = Report(main.NetDueToolStripMenuItem1, False)
+        Dim f As FrmPurchV1 = Report(main.NetDueToolStripMenuItem1, False)
+        Assert.EndsWith("Total Due :1,937.50", f.LabSum.Text)
+        Dim r As DataRowCollection = Rows(f)
         Assert.Equal(1, r.Count)
         Assert.Equal(New Object() {"C1", "Ravi", 1937.5}, r(0).ItemArray)
-        Assert.EndsWith("Total Due :1,937.50", CType(main.MdiChildren(main.MdiChildren.Length - 1), FrmPurchV1).LabSum.Text)
     End Sub
 
     <Fact>
@@ -245,7 +257,7 @@ Public Class SalesTests
         f.TxtPaid.Text = "1000"
         f.spSaveBill()
         f.Dispose()
-        Dim r As DataRowCollection = Report(main.MnuGenSalesSumm)
+        Dim r As DataRowCollection = Rows(Report(main.MnuGenSalesSumm))
         Assert.Equal(1, r.Count)
         Assert.Equal(New Object() {1.0, Today, "NB", "NB/" & Format(Today, "dd-MMM-yyyy"), 1300.0, 1000.0, 300.0}, r(0).ItemArray)
     End Sub
