@@ -123,7 +123,6 @@ Partial Class FrmPurchV1
         Me.DataGrid1.SelectionForeColor = System.Drawing.Color.White
         Me.DataGrid1.Size = New System.Drawing.Size(745, 348)
         Me.DataGrid1.TabIndex = 1
-        Me.DataGrid1.TableStyles.AddRange(New System.Windows.Forms.DataGridTableStyle() {Me.purch_item_Style, Me.item_stock_Style, Me.batch_stockStyle, Me.Purch_Summ_Style, Me.Sales_Summ_Style, Me.Sales_Item_Style, Me.supp_due_style, Me.cust_due_style, Me.profit_summbleStyle})
         '
         'purch_item_Style
         '
@@ -628,6 +627,7 @@ Partial Class FrmPurchV1
         Me.DataGridTextBoxColumn38.HeaderText = "Profit Value"
         Me.DataGridTextBoxColumn38.MappingName = "t3"
         Me.DataGridTextBoxColumn38.Width = 125
+        Me.DataGrid1.TableStyles.AddRange(New System.Windows.Forms.DataGridTableStyle() {Me.purch_item_Style, Me.item_stock_Style, Me.batch_stockStyle, Me.Purch_Summ_Style, Me.Sales_Summ_Style, Me.Sales_Item_Style, Me.supp_due_style, Me.cust_due_style, Me.profit_summbleStyle})
         '
         'Panel2
         '
