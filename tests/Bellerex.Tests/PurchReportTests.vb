@@ -5,8 +5,9 @@
 Public Class PurchReportTests
     Private WithEvents tm As Timer
     Private act As Action(Of Form)
+    Private seen As Form
 
-    ''' <summary>Runs a on the next visible dialog (search, dates, print) while it is modal.</summary>
+    ''' <summary>Runs a on the next modal dialog (search, dates, print) but message boxes.</summary>
     Private Sub OnDialog(ByVal a As Action(Of Form))
         act = a
         tm = New Timer
@@ -16,8 +17,9 @@ Public Class PurchReportTests
 
     Private Sub tm_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tm.Tick
         For Each f As Form In New ArrayList(Application.OpenForms)
-            If (TypeOf f Is FrmSearch Or TypeOf f Is FrmInputBox Or TypeOf f Is PrintPreviewDialog) AndAlso f.Visible Then
+            If f.Modal AndAlso f.Visible AndAlso f IsNot seen AndAlso f.GetType().Name <> "MessageBoxForm" Then
                 tm.Stop()
+                seen = f
                 act(f)
                 Exit For
             End If
@@ -48,26 +50,31 @@ Public Class PurchReportTests
         CLayer.executeUpdate("insert into supp_mas (scode,sname,stinno) values ('" & code & "','" & name & "','T-" & code & "')")
     End Sub
 
-    ''' <summary>A one-line purchase bill of qty at rate (no tax), paid in part.</summary>
-    Private Sub Purchase(ByVal bill As String, ByVal d As Date, ByVal scode As String, ByVal icode As String, ByVal qty As Double, ByVal rate As Double, ByVal paid As Double)
+    ''' <summary>A purchase bill, paid in part, of lines (item code, qty, rate; batch K1, no tax).</summary>
+    Private Sub Purchase(ByVal bill As String, ByVal d As Date, ByVal scode As String, ByVal paid As Double, ByVal ParamArray lines() As Object)
         Dim sname As String = CLayer.getValue("select sname from supp_mas where scode='" & scode & "'")
         Dim day As String = Format(d, "dd-MMM-yyyy")
+        Dim tot As Double = 0
         CLayer.executeUpdate("insert into purch_mas values('" & bill & "','" & day & "','" & scode & "','" & sname & "',0)")
-        CLayer.executeUpdate("insert into purch_det values('" & bill & "',1,'" & icode & "','K1','Item " & icode & "',20,0," & rate & "," & qty & ",0," & qty * rate & ",0," & qty * rate & ",0,'01-Jan-2030')")
-        CLayer.executeUpdate("insert into purch_acc (billno,adate,scode,tamt,pamt,adesc) values('" & bill & "','" & day & "','" & scode & "'," & qty * rate & "," & paid & ",'Bill Amount')")
-        If CLayer.check("select * from item_stock where icode='" & icode & "' and ibatch='K1'") Then
-            CLayer.executeUpdate("update item_stock set cstock=cstock+" & qty & " where icode='" & icode & "' and ibatch='K1'")
-        Else
-            CLayer.executeUpdate("insert into item_stock values('" & icode & "','K1','Item " & icode & "'," & rate & ",20,0,0," & qty & ",'01-Jan-2030',0)")
-        End If
+        For i As Integer = 0 To lines.Length - 1 Step 3
+            Dim icode As String = lines(i), qty As Double = lines(i + 1), rate As Double = lines(i + 2)
+            tot += qty * rate
+            CLayer.executeUpdate("insert into purch_det values('" & bill & "'," & i / 3 + 1 & ",'" & icode & "','K1','Item " & icode & "',20,0," & rate & "," & qty & ",0," & qty * rate & ",0," & qty * rate & ",0,'01-Jan-2030')")
+            If CLayer.check("select * from item_stock where icode='" & icode & "' and ibatch='K1'") Then
+                CLayer.executeUpdate("update item_stock set cstock=cstock+" & qty & " where icode='" & icode & "' and ibatch='K1'")
+            Else
+                CLayer.executeUpdate("insert into item_stock values('" & icode & "','K1','Item " & icode & "'," & rate & ",20,0,0," & qty & ",'01-Jan-2030',0)")
+            End If
+        Next
+        CLayer.executeUpdate("insert into purch_acc (billno,adate,scode,tamt,pamt,adesc) values('" & bill & "','" & day & "','" & scode & "'," & tot & "," & paid & ",'Bill Amount')")
     End Sub
 
     ''' <summary>Four bills: on the day before, on the first and on the last day, and on the day after 5-10 Mar 2024.</summary>
     Private Sub FourBills()
-        Purchase("B1", #3/4/2024#, "S1", "I1", 1, 100, 0)
-        Purchase("B2", #3/5/2024#, "S1", "I1", 2, 100, 50)
-        Purchase("B3", #3/10/2024#, "S2", "I2", 1, 300, 300)
-        Purchase("B4", #3/11/2024#, "S2", "I2", 1, 300, 0)
+        Purchase("B1", #3/4/2024#, "S1", 0, "I1", 1, 100)
+        Purchase("B2", #3/5/2024#, "S1", 50, "I1", 2, 100)
+        Purchase("B3", #3/10/2024#, "S2", 300, "I2", 1, 300)
+        Purchase("B4", #3/11/2024#, "S2", 0, "I2", 1, 300)
     End Sub
 
     ''' <summary>Clicks a report menu (answering its date dialog with 5-10 Mar 2024) and returns the report.</summary>
@@ -107,7 +114,7 @@ Public Class PurchReportTests
     Public Sub ItemSummaryTotalsTheItemsBoughtBetweenTheDays()
         Dim m As FrmMain = Main()
         FourBills()
-        Purchase("B5", #3/7/2024#, "S2", "I1", 3, 100, 0)
+        Purchase("B5", #3/7/2024#, "S2", 0, "I1", 3, 100)
         Dim f As FrmPurchV1 = Report(m, m.MnuPItemSumm)
         Assert.Equal("Total Records :2                  Total Qty :6.00                  Total Amt :800.00", f.LabSum.Text)
         Assert.Equal("I1 Item I1 100 5 500|I2 Item I2 300 1 300|", Shown(f))
@@ -131,6 +138,129 @@ Public Class PurchReportTests
         OnDialog(Sub(f) CType(f, FrmInputBox).BtnCancel.PerformClick())
         m.MnuPBillSumm.PerformClick()
         Assert.Empty(m.MdiChildren)
+        m.Hide()
+    End Sub
+
+    Private Function Modify(ByVal m As FrmMain) As FrmPurch1
+        m.MnuPchModify.PerformClick()
+        Return m.MdiChildren(0)
+    End Function
+
+    Private Function Due(ByVal scode As String) As Double
+        Return CLayer.getValue("select sum(tamt-pamt) from purch_summ where scode='" & scode & "'")
+    End Function
+
+    Private Function Stock(ByVal icode As String) As Double
+        Return CLayer.getValue("select cstock from item_stock where icode='" & icode & "'")
+    End Function
+
+    <Fact>
+    Public Sub ModifyFindsABillThroughTheSearchAndLoadsIt()
+        Dim m As FrmMain = Main()
+        FourBills()
+        Dim f As FrmPurch1 = Modify(m)
+        Dim listed As String = ""
+        OnDialog(Sub(d)
+                     Dim s As FrmSearch = d
+                     listed = s.Dg.Columns(1).HeaderText & " " & s.Dg.Rows.Count
+                     s.TxtFind.Text = "alpha"
+                     listed &= " " & s.Dg.Rows.Count
+                     s.Dg.CurrentCell = s.Dg.Rows(1).Cells(0)
+                     Ui.KeyDown(s.Dg, Keys.Enter)
+                 End Sub)
+        Ui.KeyDown(f.TxtBillNo, Keys.F1)
+        Assert.Equal("Supplier Name 4 2", listed)
+        Assert.Equal("B2", f.TxtBillNo.Text)
+        Ui.Key(f.TxtBillNo, ChrW(13))
+        Assert.Equal("05-Mar-2024 S1 Alpha Traders T-S1 200 50 150", f.DtpBDate.Text & " " & f.TxtSCode.Text & " " & f.TxtSName.Text & " " & f.TxtTinNo.Text & " " & f.TxtGTot.Text & " " & f.TxtPaid.Text & " " & f.TxtBal.Text)
+        Assert.Equal(1, f.t.Rows.Count)
+        m.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub SearchClosedWithoutAPickLeavesTheBoxEmptyAndAnUnknownBillIsNotFound()
+        Dim m As FrmMain = Main()
+        FourBills()
+        Dim f As FrmPurch1 = Modify(m)
+        f.TxtBillNo.Text = "B1"
+        OnDialog(Sub(d) d.Close())
+        Ui.Click(f.Button2)
+        Assert.Equal("", f.TxtBillNo.Text)
+        f.TxtBillNo.Text = "B9"
+        Ui.Key(f.TxtBillNo, ChrW(13))
+        Assert.Equal("Purchase bill not found...", Ui.Messages(0))
+        m.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub ProductSearchListsMethodPackAndMrp()
+        Dim m As FrmMain = Main()
+        CLayer.executeUpdate("insert into item_mas (icode,iname,imodel,ipack,mrp) values ('I1','Soap','Bar','10 Nos',12.5)")
+        m.MnuPchEntry.PerformClick()
+        Dim p As FrmPurch0 = m.MdiChildren(0)
+        Dim shown As String = ""
+        OnDialog(Sub(d)
+                     Dim s As FrmSearch = d
+                     shown = s.Dg.Columns(2).HeaderText & " " & s.Dg.Rows(0).Cells(2).Value
+                     Ui.KeyDown(s.TxtFind, Keys.Enter)
+                 End Sub)
+        Ui.KeyDown(p.TxtICode, Keys.F1)
+        Assert.Equal("Method/Pack/MRP Bar/10 Nos/Rs.12.5", shown)
+        Assert.Equal("I1", p.TxtICode.Text)
+        m.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub DeleteEntryLowersTheStockAndRewritesTheBillAmount()
+        Dim m As FrmMain = Main()
+        Purchase("B1", #3/5/2024#, "S1", 100, "I1", 2, 100, "I2", 1, 300)
+        Purchase("B2", #3/6/2024#, "S1", 0, "I1", 5, 100)
+        Dim f As FrmPurch1 = Modify(m)
+        f.spFindBill("B1")
+        f.dg.CurrentCell = New DataGridCell(0, 0)
+        Ui.Click(f.BtnDelE)
+        Assert.Equal("300 200 1", f.TxtGTot.Text & " " & f.TxtBal.Text & " " & f.t.Rows.Count)
+        Assert.Equal(5.0, Stock("I1"))
+        Assert.Equal(1.0, Stock("I2"))
+        Assert.Equal(700.0, Due("S1"))
+        f.spFindBill("B1")
+        Assert.Equal("I2", f.t.Rows(0)("icode"))
+        m.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub DeleteBillLowersTheStockAndRemovesTheBill()
+        Dim m As FrmMain = Main()
+        Purchase("B1", #3/5/2024#, "S1", 100, "I1", 2, 100, "I2", 1, 300)
+        Purchase("B2", #3/6/2024#, "S1", 0, "I1", 5, 100)
+        Dim f As FrmPurch1 = Modify(m)
+        f.spFindBill("B1")
+        Ui.Click(f.BtnDelB)
+        Assert.Equal(5.0, Stock("I1"))
+        Assert.Equal(0.0, Stock("I2"))
+        Assert.Equal(500.0, Due("S1"))
+        Assert.Equal(0, CLayer.getValue("select count(*) from purch_det where billno='B1'") + CLayer.getValue("select count(*) from purch_acc where billno='B1'"))
+        Assert.Equal("", f.TxtBillNo.Text)
+        m.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub PrintPreviewsTheBillThreeLinesAPage()
+        Dim m As FrmMain = Main()
+        Purchase("B1", #3/5/2024#, "S1", 0, "I1", 1, 10, "I2", 1, 20, "I3", 1, 30, "I4", 1, 40)
+        Dim f As FrmPurch1 = Modify(m)
+        f.spFindBill("B1")
+        Dim pages As Integer
+        AddHandler f.PDoc.PrintPage, Sub(s, e) pages += 1
+        OnDialog(Sub(d)
+                     OnDialog(Sub(p)
+                                  Ui.Pump(500)
+                                  p.Close()
+                              End Sub)
+                     d.AcceptButton.PerformClick()
+                 End Sub)
+        Ui.Click(f.Button1)
+        Assert.Equal(2, pages)
         m.Hide()
     End Sub
 End Class
