@@ -12,6 +12,11 @@ Public Class FrmInputBox
         Text = title
         LblPrompt.Text = prompt
     End Sub
+    Private Sub FrmInputBox_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' Mono: a closed dialog left owned reaches its owner from the finalizer and fails there.
+        Owner = Nothing
+    End Sub
+
     ''' <summary>Shows the box modally over Owner; True on OK, False on Cancel.</summary>
     Public Function showDateBox(ByVal title As String, ByVal prompt As String) As Boolean
         Text = title

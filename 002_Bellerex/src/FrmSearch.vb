@@ -15,6 +15,11 @@ Public Class FrmSearch
         Next
     End Sub
 
+    Private Sub FrmSearch_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' Mono: a closed dialog left owned reaches its owner from the finalizer and fails there.
+        Owner = Nothing
+    End Sub
+
     Private Sub TxtFind_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtFind.TextChanged
         Dim s As String = Replace(TxtFind.Text, "'", "''")
         dv.RowFilter = "convert(" & c1 & ",'System.String') like '%" & s & "%' or convert(" & c2 & ",'System.String') like '%" & s & "%'"

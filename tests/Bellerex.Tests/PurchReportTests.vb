@@ -105,7 +105,9 @@ Public Class PurchReportTests
     Public Sub BillSummaryAndCreditDetailsListTheBillsOfBothEndDays()
         Dim m As FrmMain = Main()
         FourBills()
-        Assert.Equal("B2 05-Mar-2024 Alpha Traders 200 50 150|B3 10-Mar-2024 Beta Stores 300 300 0|", Shown(Report(m, m.MnuPBillSumm)))
+        Dim f As FrmPurchV1 = Report(m, m.MnuPBillSumm)
+        Assert.Equal("Purchase Bill Summary between 05-Mar-2024 and 10-Mar-2024", f.DataGrid1.CaptionText)
+        Assert.Equal("B2 05-Mar-2024 Alpha Traders 200 50 150|B3 10-Mar-2024 Beta Stores 300 300 0|", Shown(f))
         Assert.Equal("B2 05-Mar-2024 Alpha Traders 200 50 150|B3 10-Mar-2024 Beta Stores 300 300 0|", Shown(Report(m, m.BillWiseNetDueToolStripMenuItem)))
         m.Hide()
     End Sub
