@@ -81,6 +81,18 @@ Public Class CLayer
         executeUpdate = cmd.ExecuteNonQuery()
         c.Close()
     End Function
+    Shared Function executeUpdate(ByVal sql As String, ByVal ParamArray values() As Object) As Integer
+        Dim c As New OleDbConnection
+        c.ConnectionString = str
+        c.Open()
+        Dim cmd As OleDbCommand = c.CreateCommand
+        cmd.CommandText = sql
+        For Each v As Object In values
+            cmd.Parameters.AddWithValue("?", v)
+        Next
+        executeUpdate = cmd.ExecuteNonQuery()
+        c.Close()
+    End Function
 
     Shared c As OleDbConnection
     Shared ccmd As OleDbCommand

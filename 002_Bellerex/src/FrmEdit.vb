@@ -1,4 +1,13 @@
 Public Class FrmEdit
-    Inherits System.Windows.Forms.Form
-    Friend t1, t2, t3, t4 As New TextBox
+    ''' <summary>
+    ''' Saves the name, pack and method of the item whose code is in t1, then closes.
+    ''' </summary>
+    Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click
+        CLayer.executeUpdate("update item_mas set iname=?,ipack=?,imodel=? where icode=?", Trim(t2.Text), Trim(t3.Text), Trim(t4.Text), t1.Text)
+        Me.Dispose()
+    End Sub
+
+    Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
+        Me.Dispose()
+    End Sub
 End Class

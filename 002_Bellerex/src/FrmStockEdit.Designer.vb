@@ -129,7 +129,7 @@ Partial Class FrmStockEdit
         Me.MRPColumn5.Format = ""
         Me.MRPColumn5.FormatInfo = Nothing
         Me.MRPColumn5.HeaderText = "MRP"
-        Me.MRPColumn5.MappingName = "irate"
+        Me.MRPColumn5.MappingName = "mrp"
         Me.MRPColumn5.Width = 75
         '
         'EDateColumn1

@@ -125,7 +125,7 @@ Public Class frmProductManager
     Private Sub NewButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewButton1.Click, EditButton2.Click, DeleteButton3.Click, CloneButton8.Click
         If sender Is NewButton1 Then
             Dim pf As New frmProducts
-            pf.Parent = Me
+            pf.parent1 = Me
             pf.Clear()
             pf.Text = "New Prodect"
             pf.Tag = "Add"
@@ -134,7 +134,7 @@ Public Class frmProductManager
         ElseIf sender Is EditButton2 Then
             If v1.SelectedItems.Count > 0 Then
                 Dim pf As New frmProducts
-                pf.Parent = Me
+                pf.parent1 = Me
                 pf.Find(v1.SelectedItems(0).Text)
                 pf.Tag = "Edit"
                 pf.Text = "Edit Product-" + v1.SelectedItems(0).Text
@@ -155,7 +155,7 @@ Public Class frmProductManager
         ElseIf sender Is CloneButton8 Then
             If v1.SelectedItems.Count > 0 Then
                 Dim pf As New frmProducts
-                pf.Parent = Me
+                pf.parent1 = Me
                 pf.Text = "Clone Item " + v1.SelectedItems(0).Text
                 pf.Find(v1.SelectedItems(0).Text)
                 ' Clearing the code makes the clone need a new key instead of reusing the

@@ -211,17 +211,17 @@ Public Class frmProducts
                 If CmbPack.Items.Contains(CmbPack.Text) = False Then
                     CmbPack.Items.Add(CmbPack.Text)
                 End If
-                ' The column order is code, description, category, manufacturer, method, supplier,
-                ' MRP, tax, min stock, location. The parent list's columns must follow the same
-                ' order.
+                ' The column order is the parent list's: code, description, method, pack, MRP,
+                ' category, manufacturer, supplier, tax, min stock, location.
                 Me.LVI = New System.Windows.Forms.ListViewItem(TxtICode.Text)
                 Me.LVI.SubItems.Add(TxtIDesc.Text)
-                Me.LVI.SubItems.Add(CmbCateg.Text)
-                Me.LVI.SubItems.Add(CmbIManu.Text)
                 Me.LVI.SubItems.Add(CmbIModel.Text)
-                Me.LVI.SubItems.Add(CmbSupp.Text)
+                Me.LVI.SubItems.Add(CmbPack.Text)
                 ' For example, 1234.5 shows as "1,234.50" and 0 shows as ".00".
                 Me.LVI.SubItems.Add(Format(Val(TxtMrp.Text), "##,###.00"))
+                Me.LVI.SubItems.Add(CmbCateg.Text)
+                Me.LVI.SubItems.Add(CmbIManu.Text)
+                Me.LVI.SubItems.Add(CmbSupp.Text)
                 Me.LVI.SubItems.Add(TxtTaxP.Text)
                 Me.LVI.SubItems.Add(TxtMStock.Text)
                 Me.LVI.SubItems.Add(CmbLoc.Text)

@@ -63,7 +63,7 @@ Public Class frmSupplierManager
             obj.frmType = frmType
             obj.personSetUp()
             obj.Clear()
-            obj.Parent = Me
+            obj.parent1 = Me
             obj.Tag = "Add"
             obj.ShowDialog()
         ElseIf sender Is EditButton2 Then
@@ -90,8 +90,8 @@ Public Class frmSupplierManager
                 obj.Tag = "Add"
                 obj.Text = "Clone " & v1.SelectedItems(0).Text
                 obj.TxtSCode.Text = ""
+                obj.parent1 = Me
                 obj.ShowDialog()
-                If Not obj.LVI Is Nothing Then v1.Items(v1.SelectedIndices(0)) = obj.LVI
             End If
         ElseIf sender Is DeleteButton3 Then
             If v1.SelectedItems.Count > 0 Then delete(v1.SelectedItems(0))
