@@ -278,7 +278,6 @@ Public Class FrmMain
         Dim fsp As New frmSupplierManager
         fsp.Text = "Supplier Manager"
         fsp.frmType = PersonType.Supplier
-        fsp.MdiParent = Me
         showForm(fsp)
 
     End Sub
@@ -287,7 +286,6 @@ Public Class FrmMain
         Dim fsp As New frmSupplierManager
         fsp.Text = "Customer Manager"
         fsp.frmType = PersonType.Customer
-        fsp.MdiParent = Me
         showForm(fsp)
 
     End Sub
