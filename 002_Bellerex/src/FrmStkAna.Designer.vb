@@ -91,8 +91,7 @@ Partial Class FrmStkAna
         Me.dg.SelectionBackColor = System.Drawing.Color.CadetBlue
         Me.dg.SelectionForeColor = System.Drawing.Color.White
         Me.dg.Size = New System.Drawing.Size(961, 438)
-        Me.dg.TabIndex = 4
-        Me.dg.TableStyles.AddRange(New System.Windows.Forms.DataGridTableStyle() {Me.stkanaStyle1, Me.itemanastyle})
+        Me.dg.TabIndex = 126
         '
         'stkanaStyle1
         '
@@ -212,6 +211,7 @@ Partial Class FrmStkAna
         Me.itemanastyle.HeaderForeColor = System.Drawing.SystemColors.ControlText
         Me.itemanastyle.MappingName = "itemana"
         Me.itemanastyle.ReadOnly = True
+        Me.dg.TableStyles.AddRange(New System.Windows.Forms.DataGridTableStyle() {Me.stkanaStyle1, Me.itemanastyle})
         '
         'ItemCodeC
         '
