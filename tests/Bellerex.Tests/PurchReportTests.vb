@@ -43,6 +43,9 @@ Public Class PurchReportTests
         CLayer.mainForm.Show()
         Supplier("S1", "Alpha Traders")
         Supplier("S2", "Beta Stores")
+        For i As Integer = 1 To 4
+            CLayer.executeUpdate("insert into item_mas (icode,iname,imodel,ipack,taxp,mrp) values ('I" & i & "','Item I" & i & "','Bar','10 Nos',0,12.5)")
+        Next
         Return CLayer.mainForm
     End Function
 
@@ -50,23 +53,26 @@ Public Class PurchReportTests
         CLayer.executeUpdate("insert into supp_mas (scode,sname,stinno) values ('" & code & "','" & name & "','T-" & code & "')")
     End Sub
 
-    ''' <summary>A purchase bill, paid in part, of lines (item code, qty, rate; batch K1, no tax).</summary>
+    ''' <summary>A bill through Purchase > Entry, paid in part, of lines (item code, qty, rate; batch K1).</summary>
     Private Sub Purchase(ByVal bill As String, ByVal d As Date, ByVal scode As String, ByVal paid As Double, ByVal ParamArray lines() As Object)
-        Dim sname As String = CLayer.getValue("select sname from supp_mas where scode='" & scode & "'")
-        Dim day As String = Format(d, "dd-MMM-yyyy")
-        Dim tot As Double = 0
-        CLayer.executeUpdate("insert into purch_mas values('" & bill & "','" & day & "','" & scode & "','" & sname & "',0)")
+        CLayer.mainForm.MnuPchEntry.PerformClick()
+        Dim f As FrmPurch0 = Array.Find(CLayer.mainForm.MdiChildren, Function(x) TypeOf x Is FrmPurch0)
+        f.TxtBillNo.Text = bill
+        f.DtpBDate.Value = d
+        f.TxtSCode.Text = scode
+        Ui.Key(f.TxtSCode, ChrW(13))
+        Ui.Click(f.BtnNew)
         For i As Integer = 0 To lines.Length - 1 Step 3
-            Dim icode As String = lines(i), qty As Double = lines(i + 1), rate As Double = lines(i + 2)
-            tot += qty * rate
-            CLayer.executeUpdate("insert into purch_det values('" & bill & "'," & i / 3 + 1 & ",'" & icode & "','K1','Item " & icode & "',20,0," & rate & "," & qty & ",0," & qty * rate & ",0," & qty * rate & ",0,'01-Jan-2030')")
-            If CLayer.check("select * from item_stock where icode='" & icode & "' and ibatch='K1'") Then
-                CLayer.executeUpdate("update item_stock set cstock=cstock+" & qty & " where icode='" & icode & "' and ibatch='K1'")
-            Else
-                CLayer.executeUpdate("insert into item_stock values('" & icode & "','K1','Item " & icode & "'," & rate & ",20,0,0," & qty & ",'01-Jan-2030',0)")
-            End If
+            f.TxtICode.Text = lines(i)
+            Ui.Key(f.TxtICode, ChrW(13))
+            f.TxtBatch.Text = "K1"
+            f.TxtIRate.Text = lines(i + 2)
+            f.TxtQty.Text = lines(i + 1)
+            Ui.Click(f.BtnAdd)
         Next
-        CLayer.executeUpdate("insert into purch_acc (billno,adate,scode,tamt,pamt,adesc) values('" & bill & "','" & day & "','" & scode & "'," & tot & "," & paid & ",'Bill Amount')")
+        f.TxtPaid.Text = paid
+        f.spSave()
+        f.Dispose()
     End Sub
 
     ''' <summary>Four bills: on the day before, on the first and on the last day, and on the day after 5-10 Mar 2024.</summary>
@@ -197,7 +203,6 @@ Public Class PurchReportTests
     <Fact>
     Public Sub ProductSearchListsMethodPackAndMrp()
         Dim m As FrmMain = Main()
-        CLayer.executeUpdate("insert into item_mas (icode,iname,imodel,ipack,mrp) values ('I1','Soap','Bar','10 Nos',12.5)")
         m.MnuPchEntry.PerformClick()
         Dim p As FrmPurch0 = m.MdiChildren(0)
         Dim shown As String = ""
