@@ -25,7 +25,7 @@ Public Class FrmPurchV1
     ''' The form is disposed here, so it cannot be shown again afterwards.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Me.Close()
+        Me.Close() ' Mono: an owned MDI child disposed while open fails
         Me.Dispose()
     End Sub
 
