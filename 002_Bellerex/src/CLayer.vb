@@ -44,6 +44,21 @@ Public Class CLayer
         c.Close()
         Return ds
     End Function
+    Shared Function getDataSet(ByVal sql As String, ByVal ParamArray values() As Object) As DataSet
+        Dim c As New OleDbConnection
+        c.ConnectionString = str
+        c.Open()
+        Dim cmd As OleDbCommand = c.CreateCommand
+        cmd.CommandText = sql
+        For Each v As Object In values
+            cmd.Parameters.AddWithValue("?", v)
+        Next
+        Dim ds As New DataSet
+        Dim da As New OleDbDataAdapter(cmd)
+        da.Fill(ds)
+        c.Close()
+        Return ds
+    End Function
 
     Shared Function getValue(ByVal sql As String)
         Dim c As New OleDbConnection
@@ -52,6 +67,23 @@ Public Class CLayer
         Dim cmd As OleDbCommand = c.CreateCommand
         cmd.CommandText = sql
         ' ExecuteScalar returns Nothing when the query returns no rows.
+        Dim dr = cmd.ExecuteScalar()
+        c.Close()
+        Try
+            Return dr
+        Catch ex As Exception
+            Return Nothing
+        End Try
+    End Function
+    Shared Function getValue(ByVal sql As String, ByVal ParamArray values() As Object)
+        Dim c As New OleDbConnection
+        c.ConnectionString = str
+        c.Open()
+        Dim cmd As OleDbCommand = c.CreateCommand
+        cmd.CommandText = sql
+        For Each v As Object In values
+            cmd.Parameters.AddWithValue("?", v)
+        Next
         Dim dr = cmd.ExecuteScalar()
         c.Close()
         Try
@@ -78,6 +110,18 @@ Public Class CLayer
         c.Open()
         Dim cmd As OleDbCommand = c.CreateCommand
         cmd.CommandText = sql
+        executeUpdate = cmd.ExecuteNonQuery()
+        c.Close()
+    End Function
+    Shared Function executeUpdate(ByVal sql As String, ByVal ParamArray values() As Object) As Integer
+        Dim c As New OleDbConnection
+        c.ConnectionString = str
+        c.Open()
+        Dim cmd As OleDbCommand = c.CreateCommand
+        cmd.CommandText = sql
+        For Each v As Object In values
+            cmd.Parameters.AddWithValue("?", v)
+        Next
         executeUpdate = cmd.ExecuteNonQuery()
         c.Close()
     End Function
