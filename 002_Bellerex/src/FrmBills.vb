@@ -5,6 +5,7 @@
 Public Class FrmBills
     Public frmType As PersonType
     Private txt, mas, acc, summ, code As String
+    Private ds As DataSet
 
     ''' <summary>
     ''' Must run after frmType is set: it picks the tables and views of the party and the captions.
@@ -53,12 +54,11 @@ Public Class FrmBills
     Private Sub TxtSCode_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtSCode.KeyPress
         If Asc(e.KeyChar) = 13 Then
             TxtSName.Text = getValue("select sname from " & mas & " where scode=?", TxtSCode.Text)
+            spShowBills()
             If TxtSName.Text = "" Then
                 MsgBox(txt + " not found ", MsgBoxStyle.Exclamation, "Find")
-                dg.DataSource = Nothing
                 TxtSCode.Focus()
             Else
-                spShowBills()
                 TxtAmt.Focus()
             End If
         End If
@@ -68,15 +68,14 @@ Public Class FrmBills
     ''' One row per bill of the party; balance is total less paid over the bill's account rows.
     ''' </summary>
     Private Sub spShowBills()
-        Dim ds As DataSet = getDataSet("select billno,bdate,sum(tamt) as tamt,sum(pamt) as pamt,sum(tamt-pamt) as bamt from " & summ & " where " & code & "=? group by billno,bdate", TxtSCode.Text)
+        ds = getDataSet("select billno,bdate,sum(tamt) as tamt,sum(pamt) as pamt,sum(tamt-pamt) as bamt from " & summ & " where " & code & "=? group by billno,bdate", TxtSCode.Text)
         ' The name must match DataGridTableStyle1.MappingName.
         ds.Tables(0).TableName = "bills"
-        dg.DataSource = ds
-        dg.DataMember = "bills"
+        dg.SetDataBinding(ds, "bills")
     End Sub
 
     Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click
-        If dg.DataSource Is Nothing OrElse dg.CurrentRowIndex < 0 Then
+        If ds Is Nothing OrElse ds.Tables(0).Rows.Count = 0 Then
             MsgBox("Select the bill", MsgBoxStyle.Information, "Save")
             TxtSCode.Focus()
         ElseIf Not IsNumeric(TxtAmt.Text) Then
