@@ -30,6 +30,19 @@ Public Class CLayer
         Return dr
     End Function
 
+    Shared Function exeSelect(ByVal sql As String, ByVal ParamArray values() As Object) As OleDbDataReader
+        Dim c As New OleDbConnection
+        c.ConnectionString = str
+        c.Open()
+        Dim cmd As OleDbCommand = c.CreateCommand
+        cmd.CommandText = sql
+        For Each v As Object In values
+            cmd.Parameters.AddWithValue("?", v)
+        Next
+        Dim dr As OleDbDataReader = cmd.ExecuteReader
+        Return dr
+    End Function
+
     Shared Function getDataSet(ByVal sql As String) As DataSet
         Dim c As New OleDbConnection
         c.ConnectionString = str
@@ -75,6 +88,24 @@ Public Class CLayer
             Return Nothing
         End Try
     End Function
+    Shared Function getValue(ByVal sql As String, ByVal ParamArray values() As Object)
+        Dim c As New OleDbConnection
+        c.ConnectionString = str
+        c.Open()
+        Dim cmd As OleDbCommand = c.CreateCommand
+        cmd.CommandText = sql
+        For Each v As Object In values
+            cmd.Parameters.AddWithValue("?", v)
+        Next
+        Dim dr = cmd.ExecuteScalar()
+        c.Close()
+        Try
+            Return dr
+        Catch ex As Exception
+            Return Nothing
+        End Try
+    End Function
+
     Shared Function getValue(ByVal sql As String, ByVal ParamArray values() As Object)
         Dim c As New OleDbConnection
         c.ConnectionString = str
@@ -417,9 +448,9 @@ Public Class CLayer
         loginUser = PersonType.Admin
         mainForm = New FrmMain()
         With New FrmSpalsh
-            ' End stops the application as soon as the splash dialog closes.
+            ' After the splash, the login and the main window run on the loop below until an End.
             .ShowDialog()
         End With
-        End
+        Application.Run()
     End Sub
 End Class
