@@ -88,23 +88,6 @@ Public Class CLayer
             Return Nothing
         End Try
     End Function
-    Shared Function getValue(ByVal sql As String, ByVal ParamArray values() As Object)
-        Dim c As New OleDbConnection
-        c.ConnectionString = str
-        c.Open()
-        Dim cmd As OleDbCommand = c.CreateCommand
-        cmd.CommandText = sql
-        For Each v As Object In values
-            cmd.Parameters.AddWithValue("?", v)
-        Next
-        Dim dr = cmd.ExecuteScalar()
-        c.Close()
-        Try
-            Return dr
-        Catch ex As Exception
-            Return Nothing
-        End Try
-    End Function
 
     Shared Function getValue(ByVal sql As String, ByVal ParamArray values() As Object)
         Dim c As New OleDbConnection
