@@ -85,7 +85,7 @@ Public Class FrmBills
         Else
             ' The bill screens write the sum of the account rows back into this row, so the
             ' amount goes into it rather than into a row of its own.
-            executeUpdate("update " & acc & " set pamt=pamt+? where billno=? and adesc='Bill Amount'", Val(TxtAmt.Text), dg.Item(dg.CurrentRowIndex, 0))
+            executeUpdate("update " & acc & " set pamt=pamt+? where billno=? and adesc='Bill Amount'", CDbl(TxtAmt.Text), dg.Item(dg.CurrentRowIndex, 0))
             TxtAmt.Text = ""
             spShowBills()
         End If

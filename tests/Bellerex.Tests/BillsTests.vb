@@ -2,8 +2,9 @@ Imports System.Linq
 
 ' Supplier payments and customer receipts (FrmBills), opened from FrmMain's menus, on bills saved
 ' in setup: supplier S1 with P1 (1000, 200 paid) and P2 (400, 0 paid), customer C1 with bill 5
-' (800, 100 paid).
+' (2000, 100 paid).
 Public Class BillsTests
+    Implements IDisposable
     Private main As FrmMain
 
     Public Sub New()
@@ -15,11 +16,15 @@ Public Class BillsTests
         CLayer.executeUpdate("insert into purch_acc values('P2','06-Mar-2024','S1',400,0,'Bill Amount','Nil','Nil','1-Jan-1900','Nil')")
         CLayer.executeUpdate("insert into cust_mas values('C1','Cus One','A','P','1','Nil','T','N','D','PA','PP','C')")
         CLayer.executeUpdate("insert into sales_mas values(5,'07-Mar-2024','C1','Cus One')")
-        CLayer.executeUpdate("insert into sales_acc values(5,'07-Mar-2024','C1',800,100,'Bill Amount','Nil','Nil','1-Jan-1900','Nil')")
+        CLayer.executeUpdate("insert into sales_acc values(5,'07-Mar-2024','C1',2000,100,'Bill Amount','Nil','Nil','1-Jan-1900','Nil')")
         Ui.Watch()
         main = New FrmMain
         CLayer.mainForm = main
         main.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        main.Hide()
     End Sub
 
     Private Function Open(ByVal item As ToolStripMenuItem, ByVal code As String) As FrmBills
@@ -39,7 +44,9 @@ Public Class BillsTests
         item.PerformClick()
         Dim v As FrmPurchV1 = main.MdiChildren.OfType(Of FrmPurchV1)().Last()
         Dim t As DataTable = CType(v.DataGrid1.DataSource, DataSet).Tables(0)
-        Return t.Rows(0)(1) & " " & t.Rows(0)("bamt") & " " & v.LabSum.Text.Substring(v.LabSum.Text.IndexOf("Total Due"))
+        NetCredit = t.Rows(0)(1) & " " & t.Rows(0)("bamt") & " " & v.LabSum.Text.Substring(v.LabSum.Text.IndexOf("Total Due"))
+        v.Hide()
+        v.Dispose()
     End Function
 
     <Fact>
@@ -58,11 +65,11 @@ Public Class BillsTests
     Public Sub CustomerReceiptLowersBillAndNetCredit()
         Dim f As FrmBills = Open(main.ReceiptsToolStripMenuItem, "C1")
         Assert.Equal("Customer Receipts", f.Text)
-        Assert.Equal(700.0, Balance(f, 0))
-        f.TxtAmt.Text = "250.5"
+        Assert.Equal(1900.0, Balance(f, 0))
+        f.TxtAmt.Text = "1,250.5"
         Ui.Click(f.BtnSave)
-        Assert.Equal(449.5, Balance(f, 0))
-        Assert.Equal("Cus One 449.5 Total Due :449.50", NetCredit(main.NetDueToolStripMenuItem1))
+        Assert.Equal(649.5, Balance(f, 0))
+        Assert.Equal("Cus One 649.5 Total Due :649.50", NetCredit(main.NetDueToolStripMenuItem1))
     End Sub
 
     ' Payments add up in the chosen bill's one 'Bill Amount' row; the other bill is untouched.
