@@ -45,8 +45,7 @@ Public Class BillsTests
         Dim v As FrmPurchV1 = main.MdiChildren.OfType(Of FrmPurchV1)().Last()
         Dim t As DataTable = CType(v.DataGrid1.DataSource, DataSet).Tables(0)
         NetCredit = t.Rows(0)(1) & " " & t.Rows(0)("bamt") & " " & v.LabSum.Text.Substring(v.LabSum.Text.IndexOf("Total Due"))
-        v.Hide()
-        v.Dispose()
+        Ui.Click(v.Button1)
     End Function
 
     <Fact>
