@@ -57,6 +57,21 @@ Public Class CLayer
         c.Close()
         Return ds
     End Function
+    Shared Function getDataSet(ByVal sql As String, ByVal ParamArray values() As Object) As DataSet
+        Dim c As New OleDbConnection
+        c.ConnectionString = str
+        c.Open()
+        Dim cmd As OleDbCommand = c.CreateCommand
+        cmd.CommandText = sql
+        For Each v As Object In values
+            cmd.Parameters.AddWithValue("?", v)
+        Next
+        Dim ds As New DataSet
+        Dim da As New OleDbDataAdapter(cmd)
+        da.Fill(ds)
+        c.Close()
+        Return ds
+    End Function
 
     Shared Function getValue(ByVal sql As String)
         Dim c As New OleDbConnection
