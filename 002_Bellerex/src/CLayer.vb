@@ -234,7 +234,7 @@ Public Class CLayer
                     End If
                 Case 5
                     If CInt(Left(n, 2)) > 19 Then
-                        result = result & getDigit(CInt(Left(n, 1)) * 10)
+                        result = result & getDigit(CInt(Left(n, 1)) * 10) & " "
                         result = result & getDigit(Mid(n, 2, 1)) & " Thousand "
                     Else
                         result = result & getDigit(Left(n, 2)) & " Thousand "
@@ -251,7 +251,7 @@ Public Class CLayer
                     n = num.ToString()
                 Case 7
                     If CInt(Left(n, 2)) > 19 Then
-                        result = result & getDigit(CInt(Left(n, 1)) * 10)
+                        result = result & getDigit(CInt(Left(n, 1)) * 10) & " "
                         result = result & getDigit(Mid(n, 2, 1)) & " Lakhs "
                     Else
                         result = result & getDigit(Left(n, 2)) & " Lakhs "
@@ -266,7 +266,7 @@ Public Class CLayer
                     n = num.ToString()
                 Case 9
                     If CInt(Left(n, 2)) > 19 Then
-                        result = result & getDigit(CInt(Left(n, 1)) * 10)
+                        result = result & getDigit(CInt(Left(n, 1)) * 10) & " "
                         result = result & getDigit(Mid(n, 2, 1)) & " Core "
                     Else
                         result = result & getDigit(Left(n, 2)) & " Core "

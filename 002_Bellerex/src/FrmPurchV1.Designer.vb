@@ -636,7 +636,7 @@ Partial Class FrmPurchV1
         Me.Panel2.Location = New System.Drawing.Point(0, 0)
         Me.Panel2.Name = "Panel2"
         Me.Panel2.Size = New System.Drawing.Size(761, 401)
-        Me.Panel2.TabIndex = 2
+        Me.Panel2.TabIndex = 4
         '
         'Button1
         '

@@ -119,6 +119,13 @@ Public Class PurchReportTests
     End Sub
 
     <Fact>
+    Public Sub ARangeWithNoBillsOpensAnEmptyReport()
+        Dim m As FrmMain = Main()
+        Assert.Equal("", Shown(Report(m, m.MnuPBillSumm)))
+        m.Hide()
+    End Sub
+
+    <Fact>
     Public Sub ItemSummaryTotalsTheItemsBoughtBetweenTheDays()
         Dim m As FrmMain = Main()
         FourBills()
