@@ -19,8 +19,7 @@ Public Class FrmStkAna
         sql = "select * from stock_view where edate<#" + Format(DtpEDate.Value.Date, "dd-MMM-yyyy") + "#"
         ds = CLayer.getDataSet(sql)
         ds.Tables(0).TableName = "stkana"
-        dg.DataSource = ds
-        dg.DataMember = "stkana"
+        dg.SetDataBinding(ds, "stkana")
     End Sub
 
     Private Sub CmbFilter_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbFilter.SelectedIndexChanged
@@ -47,8 +46,7 @@ Public Class FrmStkAna
         ds = CLayer.getDataSet(sql)
         ' Named stkana so stkanaStyle1's columns apply.
         ds.Tables(0).TableName = "stkana"
-        dg.DataSource = ds
-        dg.DataMember = "stkana"
+        dg.SetDataBinding(ds, "stkana")
     End Sub
 
     Private Sub FrmStkAna_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

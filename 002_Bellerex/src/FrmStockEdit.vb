@@ -55,8 +55,7 @@ Public Class FrmStockEdit
         Dim ds As DataSet = CLayer.getDataSet(s)
         ds.Tables(0).TableName = "stockedit"
         t = ds.Tables(0)
-        dg.DataSource = ds
-        dg.DataMember = "stockedit"
+        dg.SetDataBinding(ds, "stockedit")
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click

@@ -47,6 +47,7 @@ Public Class StockTests
         f.CmbSearch.SelectedIndex = 2
         f.Txt1.Text = "B2"
         Ui.Key(f.Txt1, ChrW(13))
+        Shows(f.dg, 7, 1, "B2")
         f.TxtQty.Text = "3"
         f.TxtSRate.Text = "1300"
         Ui.Click(f.Button1)
@@ -63,18 +64,28 @@ Public Class StockTests
         f.TxtSearch.Text = "ch"
         Ui.Click(f.Button4)
         Assert.Equal("I2 B3 4", Grid(f, "icode", "ibatch", "cstock"))
+        Shows(f.dg, 11, 0, "I2")
         f = Open(main.ProductsAnalysisToolStripMenuItem)
         Ui.Click(f.Button4)
         Assert.Equal("I1 Phone 12", Grid(f, "icode", "iname", "cstock"))
         f = Open(main.ExpiredProductListToolStripMenuItem)
         Ui.Click(f.Button3)
+        Ui.Click(f.Button3)
         Assert.Equal("I1 B1", Grid(f, "icode", "ibatch"))
+        Shows(f.dg, 11, 0, "I1")
     End Sub
 
     Private Function Open(ByVal item As ToolStripMenuItem) As Form
         item.PerformClick()
         Return main.MdiChildren(main.MdiChildren.Length - 1)
     End Function
+
+    ' The grid shows its first row through the table style's columns, after being bound again.
+    Private Sub Shows(ByVal dg As DataGrid, ByVal columns As Integer, ByVal column As Integer, ByVal first As String)
+        Assert.Equal(columns, dg.TableStyles(0).GridColumnStyles.Count)
+        Assert.True(dg.VisibleColumnCount > 0)
+        Assert.Equal(first, dg(0, column))
+    End Sub
 
     Private Function Grid(ByVal f As FrmStkAna, ByVal ParamArray cols() As String) As String
         Return String.Join(" ", (From r As DataRow In CType(f.dg.DataSource, DataSet).Tables("stkana").Rows, c In cols Select CStr(r(c))).ToArray())
