@@ -8,8 +8,8 @@ Public Class FrmSpalsh
     Dim h(C), n(C) As String
     Private Sub FrmSpalsh_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Click
         If LabClose.Visible Then
+            Close() ' Mono: a modal dialog disposed without Close leaves its owner disabled
             Dispose(True)
-            Close()
         End If
 
     End Sub
@@ -62,8 +62,8 @@ Public Class FrmSpalsh
     End Sub
 
     Private Sub LabClose_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LabClose.LinkClicked
-        Dispose(True)
         Close()
+        Dispose(True)
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick

@@ -34,6 +34,7 @@ Public Class frmProducts
     End Sub
 
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
+        Me.Close() ' Mono: a modal dialog disposed without Close leaves its owner disabled
         Me.Dispose(True)
     End Sub
 
@@ -229,6 +230,7 @@ Public Class frmProducts
                 ' Edit closes the dialog after saving. Add keeps it open and appends the row to
                 ' parent1.v1, so parent1 must be set before an add.
                 If Me.Tag = "Edit" Then
+                    Close()
                     Dispose(True)
                 Else
                     Me.parent1.v1.Items.Add(Me.LVI)

@@ -330,6 +330,7 @@ Public Class FrmSupplier
 
     Private Sub BtnClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnClose.Click
 
+        Me.Close() ' Mono: a modal dialog disposed without Close leaves its owner disabled
         Me.Dispose()
     End Sub
 
@@ -546,6 +547,7 @@ Public Class FrmSupplier
                     TxtSCode.Focus()
                     If Me.Tag = "Edit" Then
 
+                        Me.Close()
                         Me.Dispose(True)
                     Else
                         ' parent1 must be set before an Add save, because the row has already been

@@ -105,5 +105,6 @@ Public Class LoginTests
         Assert.Same(CLayer.mainForm, owner)
         Assert.Contains("make no warranty", text)
         Assert.True(about.IsDisposed)
+        Assert.True(CLayer.mainForm.Enabled)
     End Sub
 End Class

@@ -31,10 +31,12 @@ Public Class RegisterTests
                                      f.TxtMStock.Text = "3" : f.TxtTaxP.Text = "5" : f.TxtMrp.Text = "80" : f.CmbLoc.Text = "R2" : f.CmbSupp.Text = "S1"
                                  End Sub, "Button1", "BtnClose")
         Ui.Click(m.NewButton1)
+        Usable(m)
         Assert.Equal(New String() {"P2", "Torch", "M2", "Pkt", "80.00", "Light", "Nokia", "S1", "5", "3", "R2"}, Row(m.v1.Items(0)))
         Pick(m.v1, 0)
         OnDialog(Of frmProducts)(Sub(f) f.TxtMrp.Text = "90", "Button1")
         Ui.Click(m.EditButton2)
+        Usable(m)
         Assert.Equal("90.00", m.v1.Items(0).SubItems(4).Text)
         Pick(m.v1, 0)
         OnDialog(Of frmProducts)(Sub(f) f.TxtICode.Text = "P3", "Button1", "BtnClose")
@@ -53,9 +55,11 @@ Public Class RegisterTests
         Dim table As String = If(supplier, "supp_mas", "cust_mas")
         OnDialog(Of FrmSupplier)(Sub(f) FillPerson(f, "S1"), "Button1", "BtnClose")
         Ui.Click(m.NewButton1)
+        Usable(m)
         Pick(m.v1, 0)
         OnDialog(Of FrmSupplier)(Sub(f) f.TxtSName.Text = "Edited", "Button1")
         Ui.Click(m.EditButton2)
+        Usable(m)
         Assert.Equal("S1 Edited A", Items("select scode,sname,splace from " & table))
         Pick(m.v1, 0)
         OnDialog(Of FrmSupplier)(Sub(f) f.TxtSCode.Text = "S2", "Button1", "BtnClose")
@@ -96,10 +100,12 @@ Public Class RegisterTests
                                  f.t2.Text = "Mobile" : f.t3.Text = "Case" : f.t4.Text = "M9"
                              End Sub, "BtnSave")
         DoubleClick(m.v1)
+        Usable(m)
         Assert.Equal("P1 Phone Box M1", shown)
         Assert.Equal("Mobile Case M9 Nokia", Items("select iname,ipack,imodel,imanu from item_mas"))
         OnDialog(Of FrmEdit)(Sub(f) f.t2.Text = "Other", "BtnClose")
         DoubleClick(m.v1)
+        Usable(m)
         Assert.Equal("Mobile", Items("select iname from item_mas"))
     End Sub
 
@@ -126,6 +132,12 @@ Public Class RegisterTests
                                 Next
                             End Sub
         tm.Start()
+    End Sub
+
+    ' The dialog has closed: the main window and the register behind it take input again.
+    Private Sub Usable(ByVal register As Form)
+        Assert.True(main.Enabled)
+        Assert.True(register.Enabled)
     End Sub
 
     Private Sub FillPerson(ByVal f As FrmSupplier, ByVal code As String)
