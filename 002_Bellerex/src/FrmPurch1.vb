@@ -121,6 +121,7 @@ Public Class FrmPurch1
             ' The header reader is closed before the variable is reused for the detail query.
             dr.Close()
             dr = CLayer.exeSelect("select * from purch_det where billno='" & SqlText(pBillNo) & "' order by slno")
+            dg.DataSource = Nothing ' Mono: rows added under a bound grid leave its current row stuck at 0
             While dr.Read
                 Dim R As DataRow
                 R = t.NewRow()
@@ -148,6 +149,7 @@ Public Class FrmPurch1
                 ' reset TxtGTot to 0.
                 TxtGTot.Text = Val(TxtGTot.Text) + Val(dr("totamt"))
             End While
+            dg.SetDataBinding(t.DataSet, "purch")
             editmode = True
             rowCount = t.Rows.Count
         Else
@@ -360,7 +362,6 @@ Public Class FrmPurch1
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Printing is allowed only after spFindBill has found a bill.
         If editmode = True Then
-            PDlg.Document = PDoc
             If PDlg.ShowDialog = Windows.Forms.DialogResult.OK Then
                 PDoc.PrinterSettings = PDlg.PrinterSettings
                 PPv.Document = PDoc

@@ -231,14 +231,14 @@ Public Class PurchReportTests
         Purchase("B2", #3/6/2024#, "S1", 0, "I1", 5, 100)
         Dim f As FrmPurch1 = Modify(m)
         f.spFindBill("B1")
-        f.dg.CurrentCell = New DataGridCell(0, 0)
+        f.dg.CurrentCell = New DataGridCell(1, 0)
         Ui.Click(f.BtnDelE)
-        Assert.Equal("300 200 1", f.TxtGTot.Text & " " & f.TxtBal.Text & " " & f.t.Rows.Count)
-        Assert.Equal(5.0, Stock("I1"))
-        Assert.Equal(1.0, Stock("I2"))
-        Assert.Equal(700.0, Due("S1"))
+        Assert.Equal("200 100 1", f.TxtGTot.Text & " " & f.TxtBal.Text & " " & f.t.Rows.Count)
+        Assert.Equal(7.0, Stock("I1"))
+        Assert.Equal(0.0, Stock("I2"))
+        Assert.Equal(600.0, Due("S1"))
         f.spFindBill("B1")
-        Assert.Equal("I2", f.t.Rows(0)("icode"))
+        Assert.Equal("I1", f.t.Rows(0)("icode"))
         m.Hide()
     End Sub
 
@@ -264,8 +264,8 @@ Public Class PurchReportTests
         Purchase("B1", #3/5/2024#, "S1", 0, "I1", 1, 10, "I2", 1, 20, "I3", 1, 30, "I4", 1, 40)
         Dim f As FrmPurch1 = Modify(m)
         f.spFindBill("B1")
-        Dim pages As Integer
-        AddHandler f.PDoc.PrintPage, Sub(s, e) pages += 1
+        Dim previewed As New List(Of Boolean)
+        AddHandler f.PDoc.PrintPage, Sub(s, e) previewed.Add(f.PDoc.PrintController.IsPreview)
         OnDialog(Sub(d)
                      OnDialog(Sub(p)
                                   Ui.Pump(500)
@@ -274,7 +274,7 @@ Public Class PurchReportTests
                      d.AcceptButton.PerformClick()
                  End Sub)
         Ui.Click(f.Button1)
-        Assert.Equal(2, pages)
+        Assert.Equal(New Boolean() {True, True}, previewed.ToArray())
         m.Hide()
     End Sub
 End Class
