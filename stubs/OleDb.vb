@@ -72,6 +72,12 @@ Namespace Global.System.Data.OleDb
             Return Run(Function(c) New OleDbDataReader(c.ExecuteReader()))
         End Function
 
+        ' With CommandBehavior.CloseConnection, closing the reader closes the connection.
+        Public Function ExecuteReader(ByVal behavior As CommandBehavior) As OleDbDataReader
+            ExecuteReader = ExecuteReader()
+            If behavior = CommandBehavior.CloseConnection Then ExecuteReader.Connection = con
+        End Function
+
         Public Function ExecuteScalar() As Object
             Dim r As OleDbDataReader = ExecuteReader()
             If r.Read() Then Return r(0)
@@ -171,6 +177,7 @@ Namespace Global.System.Data.OleDb
     Public Class OleDbDataReader
         Friend ReadOnly Names As New List(Of String)
         Friend ReadOnly Rows As New List(Of Object())
+        Friend Connection As OleDbConnection
         Private pos As Integer = -1
 
         Friend Sub New(ByVal r As SqliteDataReader)
@@ -207,6 +214,7 @@ Namespace Global.System.Data.OleDb
         End Property
 
         Public Sub Close()
+            If Connection IsNot Nothing Then Connection.Close()
         End Sub
     End Class
 

@@ -16,7 +16,8 @@ Public Class CLayer
         cmd.CommandText = sql
         Dim dr As OleDbDataReader = cmd.ExecuteReader
         ' True when the query returns at least one row.
-        Return dr.Read
+        check = dr.Read
+        c.Close()
     End Function
 
     Shared Function exeSelect(ByVal sql As String) As OleDbDataReader
@@ -25,8 +26,8 @@ Public Class CLayer
         c.Open()
         Dim cmd As OleDbCommand = c.CreateCommand
         cmd.CommandText = sql
-        ' The connection stays open here so the caller can read rows from the returned reader.
-        Dim dr As OleDbDataReader = cmd.ExecuteReader
+        ' The connection stays open until the caller closes the returned reader.
+        Dim dr As OleDbDataReader = cmd.ExecuteReader(CommandBehavior.CloseConnection)
         Return dr
     End Function
 
@@ -39,7 +40,7 @@ Public Class CLayer
         For Each v As Object In values
             cmd.Parameters.AddWithValue("?", v)
         Next
-        Dim dr As OleDbDataReader = cmd.ExecuteReader
+        Dim dr As OleDbDataReader = cmd.ExecuteReader(CommandBehavior.CloseConnection)
         Return dr
     End Function
 
@@ -274,7 +275,7 @@ Public Class CLayer
                     num = CInt(Right(n, 7))
                     n = num.ToString()
                 Case 10
-                    result = result & getDigit(Left(n, 1)) & " Million "
+                    result = result & getDigit(Left(n, 1)) & " Billion "
                     num = CInt(Right(n, 9))
                     n = num.ToString()
                 Case Else

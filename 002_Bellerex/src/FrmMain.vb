@@ -252,6 +252,9 @@ Public Class FrmMain
 
     Private Sub LogOff_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LogOffToolStripMenuItem1.Click
         mainForm = New FrmMain
+        ' Log Off closes this window without the End that closing it otherwise runs.
+        RemoveHandler FormClosed, AddressOf FrmMain_FormClosed
+        Me.Close()
         Me.Dispose()
         Dim f As New FrmLogin
         f.ShowDialog()
@@ -341,8 +344,8 @@ Public Class FrmMain
 
     Private Sub NetDueToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NetDueToolStripMenuItem1.Click
         Dim ds As New DataSet
-        ' Rows with ccode 'NB' are kept out of the customer list. The query has no date filter, so
-        ' each balance is the all-time total per customer.
+        ' Rows with ccode 'NB' are kept out of the customer list and the total. The query has no
+        ' date filter, so each balance is the all-time total per customer.
         ds = getDataSet("select ccode,cname,sum(tamt-pamt) as bamt from sales_summ where ccode<>'NB' group by ccode,cname")
         ds.Tables(0).TableName = "cust_due"
         Dim F As New FrmPurchV1
@@ -353,7 +356,7 @@ Public Class FrmMain
         Dim r1 As Integer
         r1 = ds.Tables(0).Rows.Count
         Dim s1 As Single
-        s1 = getValue("select sum(tamt-pamt) from sales_summ")
+        s1 = getValue("select sum(tamt-pamt) from sales_summ where ccode<>'NB'")
         F.LabSum.Text = "Total Records :" & r1 & "                          Total Due :" & Format(s1, "##,###.00")
 
         F.MdiParent = Me

@@ -66,6 +66,7 @@ Partial Public Class FrmPurch0
         ' The search result always overwrites the bill number, even if the dialog returned
         ' nothing.
         TxtBillNo.Text = F.data1
+        F.Dispose()
         TxtBillNo.Focus()
     End Sub
 
@@ -81,6 +82,8 @@ Partial Public Class FrmPurch0
         TxtTaxAmt.Text = ""
         TxtBatch.Text = ""
         TxtSRate.Text = ""
+        TxtDisc.Text = ""
+        TxtFree.Text = ""
         Try
             ' The next serial number is the last row's slno plus 1. An empty table (index -1) or
             ' an unusable slno falls to the catch, which restarts at 1.

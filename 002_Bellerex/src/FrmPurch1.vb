@@ -8,6 +8,8 @@ Public Class FrmPurch1
     Inherits System.Windows.Forms.Form
     Dim editmode As Boolean
     Dim rowCount As Integer
+    ' The bill that spFindBill loaded. Deleting and printing work on it, whatever the box holds.
+    Dim billNo As String
     Friend WithEvents t As System.Data.DataTable
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         editmode = False
@@ -65,13 +67,16 @@ Public Class FrmPurch1
                 ' line quantity.
                 SqlStr = "update item_stock set cstock=cstock-" & Val(dr("qty")) & " where icode='" & SqlText(dr("icode")) & "' and ibatch='" & SqlText(dr("batch")) & "'"
                 CLayer.exeUpdate(SqlStr)
-                SqlStr = "delete from purch_det where slno=" & Val(dr("slno")) & " and billno='" & SqlText(TxtBillNo.Text) & "'"
+                SqlStr = "delete from purch_det where slno=" & Val(dr("slno")) & " and billno='" & SqlText(billNo) & "'"
                 CLayer.exeUpdate(SqlStr)
                 ' The line total is taken off before purch_acc is written, so the stored bill
                 ' amount covers only the remaining lines. For example, 1500 minus a 300 line
-                ' stores 1200. Setting TxtGTot also recomputes the balance.
+                ' stores 1200. Setting TxtGTot also recomputes the balance. Paid is shown summed
+                ' over all the bill's account rows, so this row takes it less the others.
                 TxtGTot.Text = Val(TxtGTot.Text) - Val(dr(10))
-                SqlStr = "update purch_acc set tamt=" & Val(TxtGTot.Text) & ",pamt=" & Val(TxtPaid.Text) & " where billno='" & SqlText(Trim(TxtBillNo.Text)) & "' and adesc='Bill Amount'"
+                Dim other = CLayer.getValue("select sum(pamt) from purch_acc where billno=? and adesc<>'Bill Amount'", billNo)
+                If IsDBNull(other) Then other = 0
+                SqlStr = "update purch_acc set tamt=" & Val(TxtGTot.Text) & ",pamt=" & Val(TxtPaid.Text) - other & " where billno='" & SqlText(Trim(billNo)) & "' and adesc='Bill Amount'"
                 CLayer.exeUpdate(SqlStr)
                 ' The grid row is removed only after all three statements have run, inside the
                 ' same transaction.
@@ -95,6 +100,7 @@ Public Class FrmPurch1
         TxtGTot.Text = "0"
         TxtPaid.Text = "0"
         editmode = False
+        billNo = ""
         t.Rows.Clear()
         TxtBillNo.Focus()
     End Sub
@@ -107,6 +113,7 @@ Public Class FrmPurch1
         dr = CLayer.exeSelect("select * from purch_mas where billno='" & SqlText(pBillNo) & "'")
         If dr.Read() Then
             TxtBillNo.Text = pBillNo
+            billNo = pBillNo
             DtpBDate.Text = Format(dr("bdate"), "dd-MMM-yyyy")
             ' Setting the code fires TxtSCode_TextChanged, which clears the name. The name lookup
             ' must therefore come after this line.
@@ -149,17 +156,19 @@ Public Class FrmPurch1
                 ' reset TxtGTot to 0.
                 TxtGTot.Text = Val(TxtGTot.Text) + Val(dr("totamt"))
             End While
+            dr.Close()
             dg.SetDataBinding(t.DataSet, "purch")
             editmode = True
             rowCount = t.Rows.Count
         Else
+            dr.Close()
             MsgBox("Purchase bill not found...", MsgBoxStyle.Exclamation, "Find")
         End If
     End Sub
 
     ''' <summary>
     ''' Stock is lowered only for lines loaded in t. With no bill loaded the loop does nothing, and
-    ''' the delete matches on whatever is in TxtBillNo.
+    ''' no bill matches the delete.
     ''' </summary>
     Private Sub BtnDelBill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDelB.Click
         If MsgBox("Are you sure to delete the bill ?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Deete") = MsgBoxResult.Yes Then
@@ -170,10 +179,10 @@ Public Class FrmPurch1
                 SqlStr = "update item_stock set cstock=cstock-" & Val(dr("qty")) & " where icode='" & SqlText(dr("icode")) & "' and ibatch='" & SqlText(dr("batch")) & "'"
                 CLayer.exeUpdate(SqlStr)
             Next
-            SqlStr = "delete from purch_mas where billno='" & SqlText(TxtBillNo.Text) & "'"
+            SqlStr = "delete from purch_mas where billno='" & SqlText(billNo) & "'"
             CLayer.exeUpdate(SqlStr)
-            CLayer.exeUpdate("delete from purch_det where billno=?", TxtBillNo.Text)
-            CLayer.exeUpdate("delete from purch_acc where billno=?", TxtBillNo.Text)
+            CLayer.exeUpdate("delete from purch_det where billno=?", billNo)
+            CLayer.exeUpdate("delete from purch_acc where billno=?", billNo)
             CLayer.commitTrans()
             spClearAll()
         End If
@@ -219,7 +228,7 @@ Public Class FrmPurch1
             vMargin = 110
 
             myFont = New Font("Arial", 12, FontStyle.Regular)
-            myGraphics.DrawString("Bill No :" & TxtBillNo.Text, myFont, myPen.Brush, 60, vMargin)
+            myGraphics.DrawString("Bill No :" & billNo, myFont, myPen.Brush, 60, vMargin)
             myGraphics.DrawString("Bill Date :" & DtpBDate.Text, myFont, myPen.Brush, rec.Width - 300, vMargin)
             vMargin = vMargin + 25
             myGraphics.DrawString("Supplier Name :" & TxtSName.Text, myFont, myPen.Brush, 60, vMargin)

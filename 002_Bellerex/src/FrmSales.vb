@@ -253,6 +253,10 @@ Public Class FrmSales
                     TxtTaxP.Text = r("taxp")
                     TxtEDate.Text = Format(r("edate"), "dd-MMM-yyyy")
                     TxtStock.Text = r("cstock")
+                    ' What this bill already takes of the batch is not there for another line.
+                    For Each l As DataRow In t.Rows
+                        If UCase(l("icode")) = UCase(TxtICode.Text) And UCase(l("batch")) = UCase(CmbBatch.Text) Then TxtStock.Text = Val(TxtStock.Text) - Val(l("qty"))
+                    Next
                     TxtMRate.Text = r("mrate")
                     TxtDisc.Text = "0"
                     ' This looks up the rate last charged to this customer for this item and
@@ -417,8 +421,8 @@ Public Class FrmSales
                     RptSBill.SetDataSource(ds.Tables(0))
                     frptview.RptView.ReportSource = RptSBill
                     frptview.ShowDialog()
-                    ClearAll()
                 End If
+                ClearAll()
             Catch ex As OleDbException
                 Dim errCode As Integer = ex.ErrorCode
                 ' This error code is reported as a duplicate bill number. Any other OleDb error

@@ -198,6 +198,10 @@ Public Class FrmSalesEntry
                     TxtEDate.Text = Format(r("edate"), "dd-MMM-yyyy")
                     ' TxtStock is the limit checked against the quantity in TxtQty_TextChanged.
                     TxtStock.Text = r("cstock")
+                    ' What this bill already takes of the batch is not there for another line.
+                    For Each l As DataRow In t.Rows
+                        If UCase(l("icode")) = UCase(TxtICode.Text) And UCase(l("batch")) = UCase(CmbBatch.Text) Then TxtStock.Text = Val(TxtStock.Text) - Val(l("qty"))
+                    Next
                     TxtDisc.Text = "0"
                     BtnAdd.Enabled = True
                     TxtQty.Focus()          ' focus is set to the qty textbox, leaving stock textbox

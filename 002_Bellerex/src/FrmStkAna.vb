@@ -29,6 +29,7 @@ Public Class FrmStkAna
             CmbItem.Items.Add(dr(0))
             CmbItem.SelectedIndex = 0
         End While
+        dr.Close()
 
     End Sub
 
@@ -38,10 +39,10 @@ Public Class FrmStkAna
         If type = "stock" Then
             ' The filter value has no wildcard, so it matches exactly; the trailing % makes the
             ' search a prefix match, and empty text matches all rows.
-            sql = "select * from stock_view where " + cnamef(CmbFilter.SelectedIndex) + " like '" + CmbItem.SelectedItem.ToString.Replace("'", "''") + "' and " + cnames(CmbSearch.SelectedIndex) + " like '" + TxtSearch.Text.Replace("'", "''") + "%' order by icode"
+            sql = "select * from stock_view where " + cnamef(CmbFilter.SelectedIndex) + " like '" + CmbItem.Text.Replace("'", "''") + "' and " + cnames(CmbSearch.SelectedIndex) + " like '" + TxtSearch.Text.Replace("'", "''") + "%' order by icode"
         Else
             ' Sums stock across batches per item, so batch, location and expiry show blank.
-            sql = "select icode,iname,imodel,ipack,mrp,imanu,icateg,sum(cstock) as cstock from stock_view where " + cnamef(CmbFilter.SelectedIndex) + " like '" + CmbItem.SelectedItem.ToString.Replace("'", "''") + "' and " + cnames(CmbSearch.SelectedIndex) + " like '" + TxtSearch.Text.Replace("'", "''") + "%' group by icode,iname,imodel,ipack,mrp,imanu,icateg order by icode"
+            sql = "select icode,iname,imodel,ipack,mrp,imanu,icateg,sum(cstock) as cstock from stock_view where " + cnamef(CmbFilter.SelectedIndex) + " like '" + CmbItem.Text.Replace("'", "''") + "' and " + cnames(CmbSearch.SelectedIndex) + " like '" + TxtSearch.Text.Replace("'", "''") + "%' group by icode,iname,imodel,ipack,mrp,imanu,icateg order by icode"
         End If
         ds = CLayer.getDataSet(sql)
         ' Named stkana so stkanaStyle1's columns apply.

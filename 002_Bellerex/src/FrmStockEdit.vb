@@ -12,14 +12,14 @@ Public Class FrmStockEdit
     End Sub
 
     ''' <summary>
-    ''' Reads t by the grid's row index, so it relies on the grid rows staying in the same order as
-    ''' t.Rows.
+    ''' Reads the row of t that the grid's current row shows, also when the grid has been sorted.
     ''' </summary>
     Private Sub dg_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dg.CurrentCellChanged
         Dim r As Integer = dg.CurrentRowIndex
         ' The grid reports -1 when it has no current row, so the bounds check keeps empty results
         ' from being read.
         If r >= 0 AndAlso r < t.Rows.Count() Then
+            r = t.Rows.IndexOf(CType(dg.BindingContext(dg.DataSource, dg.DataMember).Current, DataRowView).Row)
             TxtICode.Text = t.Rows(r).Item("icode").ToString()
             TxtBatch.Text = t.Rows(r).Item("ibatch").ToString()
             TxtIName.Text = t.Rows(r).Item("iname").ToString()
@@ -106,10 +106,11 @@ Public Class FrmStockEdit
         Else
             If MessageBox.Show("Do you want to save ?", "Save Purchase", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                 ' Every row with this icode and ibatch pair gets the same new values.
-                Dim s As String = "update item_stock set cstock=" + CStr(Val(TxtQty.Text)) + ",mrp=" + CStr(Val(TxtSRate.Text)) + _
-                ",taxp=" + CStr(Val(TxtTaxP.Text)) + ",edate='" + Format(DtpEDate.Value, "dd-MMM-yyyy") + _
-                "' where icode='" + Replace(TxtICode.Text, "'", "''") + "' and ibatch='" + Replace(TxtBatch.Text, "'", "''") + "'"
-                CLayer.executeUpdate(s)
+                ' The numbers are read as IsNumeric checked them, with the machine's separators.
+                Dim s As String = "update item_stock set cstock=?,mrp=?,taxp=?,edate=? where icode=? and ibatch=?"
+                CLayer.executeUpdate(s, CDbl(TxtQty.Text), CDbl(TxtSRate.Text), CDbl(TxtTaxP.Text), DtpEDate.Value.Date, TxtICode.Text, TxtBatch.Text)
+                ' Loads the list again, so the grid shows the saved values.
+                NumText1_TextChanged(sender, e)
                 TxtICode.Text = ""
                 TxtBatch.Text = ""
                 TxtIName.Text = ""

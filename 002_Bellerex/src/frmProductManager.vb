@@ -9,7 +9,7 @@ Public Class frmProductManager
     Dim cnamet() As String = {"icode", "iname", "imanu", "imodel", "icateg", "ipack", "psupp", "locn", "taxp"}
     Private Sub frmProductManager_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Setting CmbFilter's index raises its SelectedIndexChanged, which fills CmbItem. The
-        ' Refresh query reads CmbItem.SelectedItem.
+        ' Refresh query reads CmbItem's text.
         CmbSort.SelectedIndex = 0
         CmbFilter.SelectedIndex = 0
         CmbSearch.SelectedIndex = 0
@@ -23,9 +23,9 @@ Public Class frmProductManager
         Cursor = Cursors.WaitCursor
         Dim ds As DataSet = New DataSet
         ' The search text gets a trailing % for a prefix match. The filter value has no wildcard,
-        ' so it matches exactly unless it holds % or _. Quotes are doubled so a name like O'Neil
-        ' stays one literal.
-        ds = CLayer.getDataSet("select * from item_mas where " + cnames(CmbSearch.SelectedIndex) + " like '" + TxtSearch.Text.Replace("'", "''") + "%' and " + cnamef(CmbFilter.SelectedIndex) + " like '" + CmbItem.SelectedItem.ToString().Replace("'", "''") + "' " + _
+        ' so it matches exactly unless it holds % or _, and it is empty when the filter column has
+        ' no values. Quotes are doubled so a name like O'Neil stays one literal.
+        ds = CLayer.getDataSet("select * from item_mas where " + cnames(CmbSearch.SelectedIndex) + " like '" + TxtSearch.Text.Replace("'", "''") + "%' and " + cnamef(CmbFilter.SelectedIndex) + " like '" + CmbItem.Text.Replace("'", "''") + "' " + _
         " order by " + cnamet(CmbSort.SelectedIndex))
         pb.Value += 3
         Dim table As DataTable = ds.Tables(0)
@@ -63,21 +63,24 @@ Public Class frmProductManager
         For rowIndex As Integer = 0 To t2.Rows.Count - 1
             Dim groupRow As DataRow = t2.Rows(rowIndex)
             Dim grp As New ListViewGroup(groupRow(0).ToString, groupRow(0).ToString)
+            v1.Groups.Add(grp)
         Next
         For rowIndex As Integer = 0 To t1.Rows.Count - 1
             Dim row As DataRow = t1.Rows(rowIndex)
             Dim grp As ListViewGroup = v1.Groups.Item(row("icateg"))
             Dim vli As New ListViewItem(row("icode").ToString)
             vli.SubItems.Add(row("iname"))
+            vli.SubItems.Add(row("imodel"))
+            vli.SubItems.Add(row("ipack"))
+            vli.SubItems.Add(Format(row("mrp"), "##,###.00"))
             vli.SubItems.Add(row("icateg"))
             vli.SubItems.Add(row("imanu"))
-            vli.SubItems.Add(row("imodel"))
-            vli.SubItems.Add("Nil")
-            vli.SubItems.Add(Format(row("mrp"), "##,###.00"))
+            vli.SubItems.Add(row("psupp"))
             vli.SubItems.Add(row("taxp"))
             vli.SubItems.Add(row("mstock"))
             vli.SubItems.Add(row("locn"))
             grp.Items.Add(vli)
+            v1.Items.Add(vli)
             v1.Groups.Add(grp)
         Next
     End Sub
@@ -88,11 +91,12 @@ Public Class frmProductManager
             Dim row As DataRow = t1.Rows(rowIndex)
             Dim vli As New ListViewItem(row("icode").ToString)
             vli.SubItems.Add(row("iname"))
+            vli.SubItems.Add(row("imodel"))
+            vli.SubItems.Add(row("ipack"))
+            vli.SubItems.Add(Format(row("mrp"), "##,###.00"))
             vli.SubItems.Add(row("icateg"))
             vli.SubItems.Add(row("imanu"))
-            vli.SubItems.Add(row("imodel"))
-            vli.SubItems.Add("Nil")
-            vli.SubItems.Add(Format(row("mrp"), "##,###.00"))
+            vli.SubItems.Add(row("psupp"))
             vli.SubItems.Add(row("taxp"))
             vli.SubItems.Add(row("mstock"))
             vli.SubItems.Add(row("locn"))
@@ -193,6 +197,7 @@ Public Class frmProductManager
             ' and SelectedItem is Nothing.
             CmbItem.SelectedIndex = 0
         End While
+        reader.Close()
     End Sub
 
     Private Sub CmbSearch_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbSearch.SelectedIndexChanged

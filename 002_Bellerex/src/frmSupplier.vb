@@ -21,6 +21,7 @@ Public Class FrmSupplier
 
                     CmbPlace.Items.Add(x(0))
                 End While
+                x.Close()
 
                 x = CLayer. _
                         exeSelect("select distinct scateg from supp_mas order by scateg")
@@ -29,6 +30,7 @@ Public Class FrmSupplier
 
                     CmbCateg.Items.Add(x(0))
                 End While
+                x.Close()
 
                 ' Only the supplier form is recoloured; customers keep the designer colours.
                 Me.GroupBox1.BackColor = Color.IndianRed
@@ -43,6 +45,7 @@ Public Class FrmSupplier
 
                     CmbPlace.Items.Add(x(0))
                 End While
+                x.Close()
 
                 x = CLayer. _
                         exeSelect("select distinct scateg from cust_mas order by scateg")
@@ -51,6 +54,7 @@ Public Class FrmSupplier
 
                     CmbCateg.Items.Add(x(0))
                 End While
+                x.Close()
 
                 txt = "Customer"
                 ' For customers the category combo is captioned "Executive Name", but it still
@@ -324,6 +328,7 @@ Public Class FrmSupplier
                 BtnSave.Text = "Add"
                 TxtSCode.Focus()
             End If
+            x.Close()
         End If
 
     End Sub
@@ -407,6 +412,7 @@ Public Class FrmSupplier
         Else
             MsgBox(txt + " not found ", MsgBoxStyle.Exclamation, "Find")
         End If
+        dr.Close()
     End Sub
 
     ''' <summary>

@@ -121,7 +121,7 @@ Partial Class frmSupplierManager
         Me.CmbSort.Items.AddRange(New Object() {"Code", "Name", "Place", "Phone"})
         Me.CmbSort.Location = New System.Drawing.Point(579, 8)
         Me.CmbSort.Name = "CmbSort"
-        Me.CmbSort.Size = New System.Drawing.Size(179, 21)
+        Me.CmbSort.Size = New System.Drawing.Size(82, 21)
         Me.CmbSort.TabIndex = 8
         '
         'Label1
@@ -137,7 +137,7 @@ Partial Class frmSupplierManager
         '
         Me.Button1.BackColor = System.Drawing.SystemColors.Control
         Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button1.Location = New System.Drawing.Point(764, 7)
+        Me.Button1.Location = New System.Drawing.Point(667, 7)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(109, 23)
         Me.Button1.TabIndex = 2

@@ -62,9 +62,13 @@ Partial Public Class FrmPurch0
                 query = "insert into item_stock values('" & SqlStr(r("icode")) & "','" & SqlStr(r("batch")) & "','" & SqlStr(r("iname")) & "'," & r("irate") & "," & r("mrp") & "," & r("trate") & "," & r("cdisc") & "," & r("qty") & ",'" & SqlStr(r("edate")) & "'," & r("mrate") & ")"
                 CLayer.exeUpdate(query)
             End If
+            rd.Close()
         Next
-        ' Paid and grand total are written only to the bill's 'Bill Amount' account row.
-        query = "update purch_acc set pamt=" & Val(TxtPaid.Text) & ",tamt=" & Val(TxtGTot.Text) & " where billno='" & SqlStr(Trim(TxtBillNo.Text)) & "' and adesc='Bill Amount'"
+        ' Paid and grand total are written only to the bill's 'Bill Amount' account row. Paid is
+        ' shown summed over all the bill's account rows, so this row takes it less the others.
+        Dim other = CLayer.getValue("select sum(pamt) from purch_acc where billno=? and adesc<>'Bill Amount'", Trim(TxtBillNo.Text))
+        If IsDBNull(other) Then other = 0
+        query = "update purch_acc set pamt=" & Val(TxtPaid.Text) - other & ",tamt=" & Val(TxtGTot.Text) & " where billno='" & SqlStr(Trim(TxtBillNo.Text)) & "' and adesc='Bill Amount'"
         CLayer.exeUpdate(query)
 
         ' The date is written as text such as 05-Mar-2024 so the database parses it the same way
@@ -156,6 +160,7 @@ Partial Public Class FrmPurch0
                 If rd1.Read Then
                     r(14) = Format(rd1.Item(0), "dd-MMM-yyyy")
                 End If
+                rd1.Close()
                 r(15) = CLayer.getValue("select mrate from item_stock where icode='" & SqlStr(rd("icode")) & "' and ibatch='" & SqlStr(rd("ibatch")) & "'")
                 t.Rows.Add(r)
                 TxtGTot.Text = Val(TxtGTot.Text) + Val(rd("totamt"))
@@ -163,6 +168,7 @@ Partial Public Class FrmPurch0
                 TxtBillAmt.Text = Math.Round(Val(TxtBillAmt.Text) + Val(rd("NValue")), 2)
                 TxtTaxTot.Text = Math.Round(Val(TxtTaxTot.Text) + Val(rd("taxamt")), 2)
             Loop
+            rd.Close()
             ' The grand total is shown in whole units. Math.Round rounds halves to even, so 1234.5
             ' becomes 1234 and 1235.5 becomes 1236.
             TxtGTot.Text = Math.Round(Val(TxtGTot.Text), 0)
@@ -170,11 +176,14 @@ Partial Public Class FrmPurch0
             ' Marks how many rows came from the database; spEditBill inserts only rows added after
             ' this index.
             rowCount = t.Rows.Count
+            ' The bill number is locked while its bill is loaded; spClearAll unlocks it.
+            TxtBillNo.Enabled = False
             TxtICode.Enabled = True
             Panel2.Enabled = True
             btnsave.Enabled = True
             TxtICode.Focus()
         Else
+            rd.Close()
             MsgBox("Purchase bill not found...", MsgBoxStyle.Exclamation, "Find")
             Panel2.Enabled = False
             TxtSCode.Text = ""

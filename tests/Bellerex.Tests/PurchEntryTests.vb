@@ -17,7 +17,7 @@ Public Class PurchEntryTests
         Return Array.Find(CLayer.mainForm.MdiChildren, Function(x) TypeOf x Is FrmPurch0)
     End Function
 
-    ''' <summary>Types a line, rate before quantity and discount, and presses Add.</summary>
+    ''' <summary>Types a line, rate before quantity and discount (Nothing leaves the box), and presses Add.</summary>
     Private Sub Line(ByVal f As FrmPurch0, ByVal code As String, ByVal batch As String, ByVal qty As String, ByVal rate As String, ByVal disc As String)
         f.TxtICode.Text = code
         Ui.Key(f.TxtICode, ChrW(13))
@@ -25,7 +25,7 @@ Public Class PurchEntryTests
         Ui.Key(f.TxtBatch, ChrW(13))
         f.TxtIRate.Text = rate
         f.TxtQty.Text = qty
-        f.TxtDisc.Text = disc
+        If disc IsNot Nothing Then f.TxtDisc.Text = disc
         Ui.Click(f.BtnAdd)
     End Sub
 
@@ -40,7 +40,7 @@ Public Class PurchEntryTests
     Private Sub NewBill(ByVal f As FrmPurch0)
         Header(f)
         Line(f, "I1", "X1", "2", "1000", "100")
-        Line(f, "I2", "N1", "4", "50", "0")
+        Line(f, "I2", "N1", "4", "50", Nothing)
         f.TxtPaid.Text = "1000"
     End Sub
 
@@ -76,12 +76,14 @@ Public Class PurchEntryTests
         Dim f As FrmPurch0 = Open()
         NewBill(f)
         f.spSave()
+        CLayer.executeUpdate("insert into purch_acc values('P1','06-Mar-2024','S1',0,200,'Payment','Cash','Nil','1-Jan-1900','Nil')")
         f.TxtBillNo.Text = "P1"
         Ui.Key(f.TxtBillNo, ChrW(13))
+        Assert.False(f.TxtBillNo.Enabled)
         Assert.Equal(2, f.t.Rows.Count)
         Assert.Equal("N1", f.t.Rows(1)("batch"))
         Assert.Equal("2201", f.TxtGTot.Text)
-        Assert.Equal("1201", f.TxtBal.Text)
+        Assert.Equal("1001", f.TxtBal.Text)
         Assert.Equal("Sup One", f.TxtSName.Text)
         Line(f, "I1", "X1", "1", "1000", "0")
         Assert.Equal("3", f.t.Rows(2)("slno"))
@@ -89,7 +91,9 @@ Public Class PurchEntryTests
         Assert.Equal(8.0, Value("select cstock from item_stock where icode='I1' and ibatch='X1'"))
         Assert.Equal(4.0, Value("select cstock from item_stock where ibatch='N1'"))
         Assert.Equal(3.0, Value("select count(*) from purch_det where billno='P1'"))
-        Assert.Equal(3241.0, Value("select tamt from purch_acc where billno='P1'"))
+        Assert.Equal(3241.0, Value("select tamt from purch_acc where billno='P1' and adesc='Bill Amount'"))
+        Assert.Equal(1200.0, Value("select sum(pamt) from purch_acc where billno='P1'"))
+        Assert.True(f.TxtBillNo.Enabled)
         f.Dispose()
         CLayer.mainForm.Hide()
     End Sub

@@ -229,16 +229,22 @@ Public Class PurchReportTests
         Dim m As FrmMain = Main()
         Purchase("B1", #3/5/2024#, "S1", 100, "I1", 2, 100, "I2", 1, 300)
         Purchase("B2", #3/6/2024#, "S1", 0, "I1", 5, 100)
+        CLayer.executeUpdate("insert into purch_acc values('B1','06-Mar-2024','S1',0,50,'Payment','Cash','Nil','1-Jan-1900','Nil')")
         Dim f As FrmPurch1 = Modify(m)
         f.spFindBill("B1")
         f.dg.CurrentCell = New DataGridCell(1, 0)
         Ui.Click(f.BtnDelE)
-        Assert.Equal("200 100 1", f.TxtGTot.Text & " " & f.TxtBal.Text & " " & f.t.Rows.Count)
+        Assert.Equal("200 50 1", f.TxtGTot.Text & " " & f.TxtBal.Text & " " & f.t.Rows.Count)
         Assert.Equal(7.0, Stock("I1"))
         Assert.Equal(0.0, Stock("I2"))
-        Assert.Equal(600.0, Due("S1"))
+        Assert.Equal(550.0, Due("S1"))
         f.spFindBill("B1")
         Assert.Equal("I1", f.t.Rows(0)("icode"))
+        ' A number typed over the loaded one leaves the delete on the loaded bill.
+        f.TxtBillNo.Text = "B2"
+        Ui.Click(f.BtnDelE)
+        Assert.Equal(5.0, Stock("I1"))
+        Assert.Equal(1.0, CLayer.getValue("select count(*) from purch_det where billno='B2'"))
         m.Hide()
     End Sub
 
@@ -249,6 +255,7 @@ Public Class PurchReportTests
         Purchase("B2", #3/6/2024#, "S1", 0, "I1", 5, 100)
         Dim f As FrmPurch1 = Modify(m)
         f.spFindBill("B1")
+        f.TxtBillNo.Text = "B2"
         Ui.Click(f.BtnDelB)
         Assert.Equal(5.0, Stock("I1"))
         Assert.Equal(0.0, Stock("I2"))

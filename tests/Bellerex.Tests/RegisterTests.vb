@@ -49,9 +49,31 @@ Public Class RegisterTests
         Assert.Equal("P2", Items("select icode from item_mas where icode<>'P1'"))
     End Sub
 
+    <Fact>
+    Public Sub ProductListsFollowTheColumnsAndMayBeEmpty()
+        Dim m As frmProductManager = Open(main.ToolStripMenuItem3)
+        Dim t As DataTable = CLayer.getDataSet("select * from item_mas").Tables(0)
+        Dim shown() As String = {"P1", "Phone", "M1", "Box", "1,250.00", "Phone", "Nokia", "Nil", "4", "5", "R1"}
+        m.fill(t)
+        Assert.Equal(shown, Row(m.v1.Items(0)))
+        m.fill(t, CLayer.getDataSet("select distinct icateg from item_mas").Tables(0))
+        Assert.Equal(shown, Row(m.v1.Items(0)))
+        Assert.Equal("Phone", m.v1.Items(0).Group.Name)
+        ' With no products the filter lists nothing, and Refresh and the stock Search find nothing.
+        CLayer.executeUpdate("delete from item_mas")
+        m.Dispose()
+        m = Open(main.ToolStripMenuItem3)
+        Ui.Click(m.Button1)
+        Assert.Equal(0, m.v1.Items.Count)
+        Dim s As FrmStkAna = Open(main.StockAnalysisToolStripMenuItem)
+        Ui.Click(s.Button4)
+        Assert.Equal(0, CType(s.dg.DataSource, DataSet).Tables(0).Rows.Count)
+    End Sub
+
     <Theory, InlineData(True), InlineData(False)>
     Public Sub SupplierOrCustomerAddEditCloneDelete(ByVal supplier As Boolean)
         Dim m As frmSupplierManager = Open(If(supplier, main.SuppliersToolStripMenuItem, main.RegisterToolStripMenuItem1))
+        Assert.True(m.Button1.Right <= m.Button1.Parent.ClientSize.Width, "Refresh lies inside its panel")
         Dim table As String = If(supplier, "supp_mas", "cust_mas")
         OnDialog(Of FrmSupplier)(Sub(f) FillPerson(f, "S1"), "Button1", "BtnClose")
         Ui.Click(m.NewButton1)

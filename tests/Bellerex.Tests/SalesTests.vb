@@ -35,8 +35,8 @@ Public Class SalesTests
         qty.Text = n
     End Sub
 
-    ' Bill 1 for the new customer C1: 2 of I1 (2600) and 3 of I2 (337.5), 1000 paid.
-    Private Function SaveBill(Optional ByVal print As Boolean = False) As FrmSales
+    ' Bill 1 (or billNo) for the new customer C1: 2 of I1 (2600) and 3 of I2 (337.5), 1000 paid.
+    Private Function SaveBill(Optional ByVal print As Boolean = False, Optional ByVal billNo As String = Nothing) As FrmSales
         Dim f As FrmSales = Open(main.MnuBilling)
         f.ChkPrint.Checked = print
         f.TxtSCode.Text = "C1"
@@ -49,6 +49,7 @@ Public Class SalesTests
         Line(f.TxtICode, f.CmbBatch, f.TxtQty, "I2", "3")
         Ui.Click(f.BtnAdd)
         f.TxtPaid.Text = "1000"
+        If billNo IsNot Nothing Then f.TxtBillNo.Text = billNo
         f.spSaveBill()
         Return f
     End Function
@@ -113,8 +114,8 @@ Public Class SalesTests
 
     <Fact>
     Public Sub SavingTheSameBillAgainIsRefusedAndRolledBack()
-        Dim f As FrmSales = SaveBill()
-        f.spSaveBill()
+        SaveBill().Dispose()
+        Dim f As FrmSales = SaveBill(billNo:="1")
         Assert.Equal("Already existing bill no.", Ui.Messages(Ui.Messages.Count - 1))
         Assert.Equal(8.0, Value("select cstock from item_stock where icode='I1'"))
         Assert.Equal(2.0, Value("select count(*) from sales_det"))
@@ -127,7 +128,17 @@ Public Class SalesTests
         Line(f.TxtICode, f.CmbBatch, f.TxtQty, "I1", "11")
         Assert.Equal("Stock Less...!", Ui.Messages(0))
         Assert.False(f.BtnAdd.Enabled)
-        f.Dispose()
+        ' A second line of the batch gets what the first leaves, on either sales screen.
+        f.TxtIDesc.Text = "IME1"
+        Dim g As FrmSalesEntry = Open(main.MnuGenSales)
+        For Each x As Object() In New Object()() {New Object() {f, f.TxtICode, f.CmbBatch, f.TxtQty, f.BtnAdd}, New Object() {g, g.TxtICode, g.CmbBatch, g.TxtQty, g.BtnAdd}}
+            Line(x(1), x(2), x(3), "I1", "6")
+            Ui.Click(x(4))
+            Line(x(1), x(2), x(3), "I1", "5")
+            Assert.False(x(4).Enabled)
+            x(0).Dispose()
+        Next
+        Assert.Equal(New String() {"Stock Less...!", "Stock Less...!", "Stock Less...!"}, Ui.Messages.ToArray())
     End Sub
 
     <Fact>
@@ -137,6 +148,8 @@ Public Class SalesTests
         Assert.Equal("1", f.TxtBillNo.Text)
         f.Dispose()
         f = SaveBill()
+        Assert.Equal("2", f.TxtBillNo.Text)
+        Assert.Equal(0, f.t.Rows.Count)
         Ui.Click(f.Button4)
         Assert.Equal("2", f.TxtBillNo.Text)
         Assert.Equal(0, f.t.Rows.Count)

@@ -44,14 +44,18 @@ Public Class StockTests
     Public Sub StockEditChangesOneBatch()
         Dim f As FrmStockEdit = Open(main.MnuStockEdit)
         Assert.Equal("Charger B3 99 Phone B1 1250 Phone B2 1250", String.Join(" ", (From i In Enumerable.Range(0, 3) Select f.dg(i, 2) & " " & f.dg(i, 1) & " " & f.dg(i, 4)).ToArray()))
+        ' Sorted as a click on the Batch header sorts it, the grid's second row is B2.
+        CType(CType(f.dg.BindingContext(f.dg.DataSource, f.dg.DataMember), CurrencyManager).List, DataView).Sort = "ibatch DESC"
+        f.dg.CurrentCell = New DataGridCell(1, 0)
+        Assert.Equal("B2", f.TxtBatch.Text)
         f.CmbSearch.SelectedIndex = 2
         f.Txt1.Text = "B2"
         Ui.Key(f.Txt1, ChrW(13))
         Shows(f.dg, 7, 1, "B2")
-        f.TxtQty.Text = "3"
+        f.TxtQty.Text = "1,000"
         f.TxtSRate.Text = "1300"
         Ui.Click(f.Button1)
-        Assert.Equal("B1 5 1250 B2 3 1300 B3 4 99", Items("select ibatch,cstock,mrp from item_stock order by ibatch"))
+        Assert.Equal("B1 5 1250 B2 1000 1300 B3 4 99", Items("select ibatch,cstock,mrp from item_stock order by ibatch"))
     End Sub
 
     <Fact>
