@@ -27,8 +27,7 @@ Public Class CLayer
         Dim cmd As OleDbCommand = c.CreateCommand
         cmd.CommandText = sql
         ' The connection stays open until the caller closes the returned reader.
-        Dim dr As OleDbDataReader = cmd.ExecuteReader(CommandBehavior.CloseConnection)
-        Return dr
+        Return cmd.ExecuteReader(CommandBehavior.CloseConnection)
     End Function
 
     Shared Function exeSelect(ByVal sql As String, ByVal ParamArray values() As Object) As OleDbDataReader
@@ -40,8 +39,7 @@ Public Class CLayer
         For Each v As Object In values
             cmd.Parameters.AddWithValue("?", v)
         Next
-        Dim dr As OleDbDataReader = cmd.ExecuteReader(CommandBehavior.CloseConnection)
-        Return dr
+        Return cmd.ExecuteReader(CommandBehavior.CloseConnection)
     End Function
 
     Shared Function getDataSet(ByVal sql As String) As DataSet
@@ -81,10 +79,10 @@ Public Class CLayer
         Dim cmd As OleDbCommand = c.CreateCommand
         cmd.CommandText = sql
         ' ExecuteScalar returns Nothing when the query returns no rows.
-        Dim dr = cmd.ExecuteScalar()
+        Dim value = cmd.ExecuteScalar()
         c.Close()
         Try
-            Return dr
+            Return value
         Catch ex As Exception
             Return Nothing
         End Try
@@ -99,10 +97,10 @@ Public Class CLayer
         For Each v As Object In values
             cmd.Parameters.AddWithValue("?", v)
         Next
-        Dim dr = cmd.ExecuteScalar()
+        Dim value = cmd.ExecuteScalar()
         c.Close()
         Try
-            Return dr
+            Return value
         Catch ex As Exception
             Return Nothing
         End Try
@@ -180,17 +178,15 @@ Public Class CLayer
         ' Example: 25.50 gives rpl "25" and paise 50, which produces "Twenty Five Rupees Fifty
         ' Paise  Only.". An amount of 0 yields just " Only." because getDigit(0) is empty.
         Dim paise As String = Math.Round(amt - Integer.Parse(Fix(amt)), 2) * 100
-        Dim result As String = ""
         rpl = Trim(getWords(rpl))
         paise = Trim(getWords(paise))
         If rpl <> "" Then
-            rpl = CStr(rpl) & " Rupees "
+            rpl = rpl & " Rupees "
         End If
         If paise <> "" Then
-            paise = CStr(paise) & " Paise "
+            paise = paise & " Paise "
         End If
-        result = CStr(rpl) & CStr(paise) & " Only."
-        Return result
+        Return rpl & paise & " Only."
     End Function
 
     Private Shared Function getWords(ByVal amt As String) As String

@@ -232,12 +232,12 @@ Partial Public Class FrmPurch0
 
             y = 110
             f = New Font("Arial", 12, FontStyle.Regular)
-            G.DrawString("Bill No :" & TxtBillNo.Text, f, p.Brush, 60, CInt(y))
-            G.DrawString("Bill Date :" & Format(DtpBDate.Value, "dd-MMM-yyyy"), f, p.Brush, r.Width - 300, CInt(y))
+            G.DrawString("Bill No :" & TxtBillNo.Text, f, p.Brush, 60, y)
+            G.DrawString("Bill Date :" & Format(DtpBDate.Value, "dd-MMM-yyyy"), f, p.Brush, r.Width - 300, y)
             y += 25
-            G.DrawString("Supplier Name :" & TxtSName.Text, f, p.Brush, 60, CInt(y))
+            G.DrawString("Supplier Name :" & TxtSName.Text, f, p.Brush, 60, y)
             y += 25
-            G.DrawString("TIN No :" & TxtTinNo.Text, f, p.Brush, 60, CInt(y))
+            G.DrawString("TIN No :" & TxtTinNo.Text, f, p.Brush, 60, y)
         Else
             f = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
             G.DrawString("...Continued From :" & CStr(pageNo - 1), f, p.Brush, 50, y)
@@ -246,17 +246,17 @@ Partial Public Class FrmPurch0
         G.DrawLine(p, x + 40, y + 20, r.Width - 40, y + 20)
         y += 30
         f = New Font("Arial", 8, FontStyle.Bold)
-        G.DrawString("SlNo", f, p.Brush, x + 40, CInt(y))
-        G.DrawString("Item", f, p.Brush, x + 80, CInt(y))
-        G.DrawString("Tax", f, p.Brush, x + 240, CInt(y))
-        G.DrawString("Unit Price", f, p.Brush, x + 280, CInt(y))
-        G.DrawString("Qty.", f, p.Brush, x + 345, CInt(y))
-        G.DrawString("Gross Amt.", f, p.Brush, x + 380, CInt(y))
-        G.DrawString("Cash Disc.", f, p.Brush, x + 450, CInt(y))
-        G.DrawString("Net Value", f, p.Brush, x + 530, CInt(y))
-        G.DrawString("Tax Amt ", f, p.Brush, x + 610, CInt(y))
-        G.DrawString("Total ", f, p.Brush, x + 710, CInt(y))
-        G.DrawString("Free/Gift ", f, p.Brush, x + 750, CInt(y))
+        G.DrawString("SlNo", f, p.Brush, x + 40, y)
+        G.DrawString("Item", f, p.Brush, x + 80, y)
+        G.DrawString("Tax", f, p.Brush, x + 240, y)
+        G.DrawString("Unit Price", f, p.Brush, x + 280, y)
+        G.DrawString("Qty.", f, p.Brush, x + 345, y)
+        G.DrawString("Gross Amt.", f, p.Brush, x + 380, y)
+        G.DrawString("Cash Disc.", f, p.Brush, x + 450, y)
+        G.DrawString("Net Value", f, p.Brush, x + 530, y)
+        G.DrawString("Tax Amt ", f, p.Brush, x + 610, y)
+        G.DrawString("Total ", f, p.Brush, x + 710, y)
+        G.DrawString("Free/Gift ", f, p.Brush, x + 750, y)
         G.DrawLine(p, x + 40, y + 20, r.Width - 40, y + 20)
         f = New Font("Courier New", 8, FontStyle.Regular)
         y += 30
@@ -264,36 +264,36 @@ Partial Public Class FrmPurch0
         ' Prints at most 3 lines per page. The row is read before the count check, so t must hold
         ' at least one row when printing starts.
         Do While c < 3
-            G.DrawString(t.Rows(j)("slno").ToString, f, p.Brush, x + 40, CInt(y))
-            G.DrawString(t.Rows(j)("iname").ToString, f, p.Brush, x + 60, CInt(y))
-            G.DrawString(t.Rows(j)("trate").ToString, f, p.Brush, x + 250, CInt(y))
+            G.DrawString(t.Rows(j)("slno").ToString, f, p.Brush, x + 40, y)
+            G.DrawString(t.Rows(j)("iname").ToString, f, p.Brush, x + 60, y)
+            G.DrawString(t.Rows(j)("trate").ToString, f, p.Brush, x + 250, y)
             ' "#,###0.00" gives thousands separators and two decimals, e.g. 1234.5 prints as
             ' 1,234.50. Padding right-aligns the figure in the Courier column.
             q = Format(Val(t.Rows(j)("irate")), "#,###0.00")
             q = q.PadLeft(14, " ")
-            G.DrawString(q, f, p.Brush, x + 230, CInt(y))
+            G.DrawString(q, f, p.Brush, x + 230, y)
             q = t.Rows(j)("qty").ToString.PadLeft(6, " ")
-            G.DrawString(q, f, p.Brush, x + 320, CInt(y))
+            G.DrawString(q, f, p.Brush, x + 320, y)
             q = Format(Val(t.Rows(j)("GValue").ToString), "#,###0.00").PadLeft(12, " ")
-            G.DrawString(q, f, p.Brush, 360, CInt(y))
+            G.DrawString(q, f, p.Brush, 360, y)
             q = Format(Val(t.Rows(j)("CDisc").ToString), "#,###0.00").PadLeft(12, " ")
-            G.DrawString(q, f, p.Brush, 415, CInt(y))
+            G.DrawString(q, f, p.Brush, 415, y)
             ' Totals build up row by row across all pages and are printed only once, on the last
             ' page.
             nvtot += Val(t.Rows(j)("NValue").ToString)
             q = Format(Val(t.Rows(j)("NValue").ToString), "#,###0.00").PadLeft(12, " ")
-            G.DrawString(q, f, p.Brush, 500, CInt(y))
+            G.DrawString(q, f, p.Brush, 500, y)
 
             taxtot += Val(t.Rows(j)("TaxAmt").ToString)
             q = Format(Val(t.Rows(j)("TaxAmt").ToString), "#,###0.00").PadLeft(8, " ")
-            G.DrawString(q, f, p.Brush, 605, CInt(y))
+            G.DrawString(q, f, p.Brush, 605, y)
 
             gtot += Val(t.Rows(j)("total").ToString)
             q = Format(Val(t.Rows(j)("total").ToString), "#,###0.00").PadLeft(12, " ")
-            G.DrawString(q, f, p.Brush, 660, CInt(y))
+            G.DrawString(q, f, p.Brush, 660, y)
 
             q = Format(Val(t.Rows(j)("gift").ToString), "#,###0.00").PadLeft(12, " ")
-            G.DrawString(q, f, p.Brush, 720, CInt(y))
+            G.DrawString(q, f, p.Brush, 720, y)
 
             y += 20
             c += 1
@@ -314,11 +314,11 @@ Partial Public Class FrmPurch0
 
             f = New Font("Courier New", 8, FontStyle.Bold)
             q = Format(nvtot, "#,###0.00").PadLeft(12, " ")
-            G.DrawString("Total :" & q, f, p.Brush, 452, CInt(y + 3))
+            G.DrawString("Total :" & q, f, p.Brush, 452, y + 3)
             q = Format(taxtot, "#,###0.00").PadLeft(12, " ")
-            G.DrawString(q, f, p.Brush, 578, CInt(y + 3))
+            G.DrawString(q, f, p.Brush, 578, y + 3)
             q = Format(gtot, "#,###0.00").PadLeft(12, " ")
-            G.DrawString(q, f, p.Brush, 660, CInt(y + 3))
+            G.DrawString(q, f, p.Brush, 660, y + 3)
 
             G.DrawLine(p, x + 40, y + 20, r.Width - 40, y + 20)
 

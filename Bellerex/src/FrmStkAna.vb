@@ -12,9 +12,8 @@ Public Class FrmStkAna
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Dim sql, condition As String
+        Dim sql As String
         Dim ds As DataSet
-        condition = ""
         ' Strict <, so stock expiring on the chosen day itself is left out.
         sql = "select * from stock_view where edate<#" + Format(DtpEDate.Value.Date, "dd-MMM-yyyy") + "#"
         ds = CLayer.getDataSet(sql)

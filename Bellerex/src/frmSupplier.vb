@@ -90,7 +90,6 @@ Public Class FrmSupplier
         ' Required fields are checked in screen order, and only the first empty one is reported
         ' and focused. E-mail is the only optional field.
         Dim str, msg As String
-        Dim xy As OleDbException
         If Trim(TxtSCode.Text) = "" Then
             MsgBox("Enter the " + txt + " code", vbInformation, "Save")
             TxtSCode.Focus()
@@ -231,16 +230,16 @@ Public Class FrmSupplier
                     CmbCateg.Text = ""
                     TxtSCode.Focus()
                 End If
-            Catch xy
+            Catch ex As OleDbException
                 ' Only this error code is reported as a duplicate code. Any other OLE DB error is
                 ' shown as its bare number, and exceptions that are not OleDbException are not
                 ' caught here.
-                Dim errCode As Integer = xy.ErrorCode
+                Dim errCode As Integer = ex.ErrorCode
                 If errCode = -2147467259 Then
                     MsgBox("Already existing " & txt & " code.", MsgBoxStyle.Exclamation, "Save")
                     TxtSCode.Focus()
                 Else
-                    MsgBox(xy.ErrorCode)
+                    MsgBox(ex.ErrorCode)
                 End If
             End Try
         End If
@@ -422,7 +421,6 @@ Public Class FrmSupplier
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim str, msg As String
-        Dim xy As OleDbException
         If Trim(TxtSCode.Text) = "" Then
             MsgBox("Enter the " + txt + " code", vbInformation, "Save")
             TxtSCode.Focus()
@@ -562,13 +560,13 @@ Public Class FrmSupplier
                     End If
 
                 End If
-            Catch xy
-                Dim errCode As Integer = xy.ErrorCode
+            Catch ex As OleDbException
+                Dim errCode As Integer = ex.ErrorCode
                 If errCode = -2147467259 Then
                     MsgBox("Already existing " & txt & " code.", MsgBoxStyle.Exclamation, "Save")
                     TxtSCode.Focus()
                 Else
-                    MsgBox(xy.ErrorCode)
+                    MsgBox(ex.ErrorCode)
                 End If
             End Try
         End If
