@@ -52,7 +52,7 @@ Public Class FrmBills
     End Sub
 
     Private Sub TxtSCode_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtSCode.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             TxtSName.Text = getValue("select sname from " & mas & " where scode=?", TxtSCode.Text)
             spShowBills()
             If TxtSName.Text = "" Then

@@ -26,7 +26,7 @@ Partial Public Class FrmPurch0
     End Sub
 
     Private Sub EnterKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtBillNo.KeyPress, TxtSCode.KeyPress, TxtICode.KeyPress, TxtBatch.KeyPress
-        If Asc(e.KeyChar) <> 13 Then Exit Sub
+        If Asc(e.KeyChar) <> Keys.Enter Then Exit Sub
         Dim rd As OleDb.OleDbDataReader
         If sender Is TxtBillNo Then
             spFindBill(TxtBillNo.Text)

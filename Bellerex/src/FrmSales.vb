@@ -189,8 +189,7 @@ Public Class FrmSales
     End Sub
 
     Private Sub EnterKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtSCode.KeyPress, TxtICode.KeyPress, CmbBatch.KeyPress
-        ' 13 is the Enter key.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
 
             If sender Is TxtSCode Then
 

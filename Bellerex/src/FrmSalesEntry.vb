@@ -154,9 +154,8 @@ Public Class FrmSalesEntry
         End If
     End Sub
     Private Sub EnterKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtICode.KeyPress, CmbBatch.KeyPress
-        ' 13 is the Enter key. Looking up the item and loading the batch each happen only on
-        ' Enter.
-        If Asc(e.KeyChar) = 13 Then
+        ' Looking up the item and loading the batch each happen only on Enter.
+        If Asc(e.KeyChar) = Keys.Enter Then
             If sender Is TxtICode Then
                 Dim r As OleDb.OleDbDataReader = exeSelect("select * From item_mas where icode='" & SqlText(TxtICode.Text) & "'")
                 If r.Read Then

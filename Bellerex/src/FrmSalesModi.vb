@@ -18,7 +18,7 @@ Public Class FrmSalesModi
     End Sub
 
     Private Sub EnterKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtBillNo.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             spFindBill(TxtBillNo.Text)
         End If
     End Sub

@@ -1,7 +1,6 @@
 Public Class FrmSpalsh
     ''' <summary>
-    ''' C is the last index, so h and n each hold C + 1 = 10 messages; the tick wraps j at the
-    ''' literal 9, which must change along with C.
+    ''' C is the last index, so h and n each hold C + 1 = 10 messages; the tick wraps j after C.
     ''' </summary>
     Const C As Integer = 9
     Dim j, k As Integer
@@ -73,7 +72,7 @@ Public Class FrmSpalsh
 
         j = j + 1
         k = 1
-        If j > 9 Then j = 0
+        If j > C Then j = 0
         ' Only the start-up splash, where LabClose is hidden, ends on its first tick and runs the
         ' trial and registration checks before opening login; the about box keeps rotating
         ' messages.

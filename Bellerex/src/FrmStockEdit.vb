@@ -64,7 +64,7 @@ Public Class FrmStockEdit
 
     Private Sub Txt1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt1.KeyPress
         ' Enter loads the first matching row into the edit fields and moves focus to the grid.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             If t.Rows.Count > 0 Then
                 TxtICode.Text = t.Rows(0).Item("icode").ToString()
                 TxtBatch.Text = t.Rows(0).Item("ibatch").ToString()

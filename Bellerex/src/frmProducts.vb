@@ -20,7 +20,7 @@ Public Class frmProducts
     ''' Enter moves focus from manufacturer to method, then category, then location, then tax.
     ''' </summary>
     Private Sub EnterKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles CmbIManu.KeyPress, CmbIModel.KeyPress, CmbCateg.KeyPress, CmbLoc.KeyPress
-        If Microsoft.VisualBasic.Asc(e.KeyChar) = 13 Then
+        If Microsoft.VisualBasic.Asc(e.KeyChar) = Keys.Enter Then
             If sender Is CmbIManu Then
                 CmbIModel.Focus()
             ElseIf sender Is CmbIModel Then

@@ -134,8 +134,8 @@ Partial Public Class NumText
     End Sub
 
     Private Sub NumText_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
-        ' Code 13 is Enter and 27 is Escape; both actions need GetKeyPress set to True.
-        If Asc(e.KeyChar) = 13 And kp = True Then
+        ' Both Enter and Escape need GetKeyPress set to True.
+        If Asc(e.KeyChar) = Keys.Enter And kp = True Then
             ' Only NumericOnly content is rechecked here; other types move on without a check.
             If Text <> "" And Not IsNumeric(Text) And dtype = TextType.NumericOnly Then
                 If msg = "" Then
@@ -151,7 +151,7 @@ Partial Public Class NumText
                     nc.Focus()
                 End If
             End If
-        ElseIf Asc(e.KeyChar) = 27 And kp = True Then
+        ElseIf Asc(e.KeyChar) = Keys.Escape And kp = True Then
             Text = ""
         End If
     End Sub
