@@ -2,14 +2,14 @@ Public Class FrmMain
     Public Sub showForm(ByVal f As Form)
 
         Dim i As Integer
-        Dim p1 As Boolean = False
+        Dim found As Boolean = False
         Dim forms() As Form = MdiChildren
         For i = 0 To forms.Length - 1
             ' An open child counts as a match only when both its type and its Text are equal, so
             ' two windows of one class with different captions can be open side by side.
             If forms(i).GetType Is f.GetType Then
                 If forms(i).Text = f.Text Then
-                    p1 = True
+                    found = True
                     Exit For
                 End If
             End If
@@ -18,7 +18,7 @@ Public Class FrmMain
 
         ' When a match is found, the new instance is never shown and the existing window is
         ' brought forward. i still points at the match because the loop left through Exit For.
-        If p1 = True Then 'If Find Then
+        If found = True Then
             f = Nothing
             forms(i).Activate() 'making Focus
             forms(i).Focus() 'Making Focus
@@ -186,7 +186,7 @@ Public Class FrmMain
 
     End Sub
 
-    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuGenSales.Click
+    Private Sub MnuGenSales_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuGenSales.Click
         Dim f As New FrmSalesEntry
         showForm(f)
     End Sub
@@ -293,7 +293,7 @@ Public Class FrmMain
 
     End Sub
 
-    Private Sub ToolStripMenuItem3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
+    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
 
             Dim f As New frmProductManager
             showForm(f)

@@ -30,7 +30,7 @@ Public Class FrmStockEdit
         End If
     End Sub
 
-    Private Sub NumText1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt1.TextChanged
+    Private Sub Txt1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt1.TextChanged
         Dim s As String = "select * from item_stock order by iname"
         TxtICode.Text = ""
         TxtBatch.Text = ""
@@ -109,7 +109,7 @@ Public Class FrmStockEdit
                 Dim s As String = "update item_stock set cstock=?,mrp=?,taxp=?,edate=? where icode=? and ibatch=?"
                 CLayer.executeUpdate(s, CDbl(TxtQty.Text), CDbl(TxtSRate.Text), CDbl(TxtTaxP.Text), DtpEDate.Value.Date, TxtICode.Text, TxtBatch.Text)
                 ' Loads the list again, so the grid shows the saved values.
-                NumText1_TextChanged(sender, e)
+                Txt1_TextChanged(sender, e)
                 TxtICode.Text = ""
                 TxtBatch.Text = ""
                 TxtIName.Text = ""
